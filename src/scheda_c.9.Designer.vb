@@ -1,0 +1,60 @@
+Partial Class scheda_c
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LBLprovincia As System.Windows.Forms.Label
+    Friend WithEvents CMBregione2 As System.Windows.Forms.ComboBox
+    Friend WithEvents LBLregione As System.Windows.Forms.Label
+    Friend WithEvents GRBinqual As System.Windows.Forms.GroupBox
+    Friend WithEvents IPBrappr As System.Windows.Forms.PictureBox
+    Friend WithEvents RBTrappr As System.Windows.Forms.RadioButton
+    Friend WithEvents RBTammin As System.Windows.Forms.RadioButton
+    Friend WithEvents IPBammin As System.Windows.Forms.PictureBox
+    Friend WithEvents RBTpropr As System.Windows.Forms.RadioButton
+    Friend WithEvents TXBcf As System.Windows.Forms.TextBox
+    Friend WithEvents LBLcf As System.Windows.Forms.Label
+    Friend WithEvents TXBcivico As System.Windows.Forms.TextBox
+    Friend WithEvents LBLcivico As System.Windows.Forms.Label
+    Friend WithEvents TXBvia As System.Windows.Forms.TextBox
+    Friend WithEvents LBLvia As System.Windows.Forms.Label
+    Friend WithEvents DTPna As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TXBcognome As System.Windows.Forms.TextBox
+    Friend WithEvents TXBnome As System.Windows.Forms.TextBox
+    Friend WithEvents LBLresid As System.Windows.Forms.Label
+    Friend WithEvents LBLil As System.Windows.Forms.Label
+    Friend WithEvents LBLnato As System.Windows.Forms.Label
+    Friend WithEvents LBLcognome As System.Windows.Forms.Label
+    Friend WithEvents LBLnome As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents RBTestero2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBTitalia2 As System.Windows.Forms.RadioButton
+    Friend WithEvents TBCdatigenerali As System.Windows.Forms.TabControl
+    Friend WithEvents Pm1 As System.Windows.Forms.Panel
+    Friend WithEvents GRBanno As System.Windows.Forms.GroupBox
+    Friend WithEvents CKBsgombero As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents DTPdatasgombero As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RBTnosgomb As System.Windows.Forms.RadioButton
+    Friend WithEvents RBTsisgomb As System.Windows.Forms.RadioButton
+    Friend WithEvents IPBsgomb As System.Windows.Forms.PictureBox
+    Friend WithEvents TXBprotocollo As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GRBuso As System.Windows.Forms.GroupBox
+    Friend WithEvents HPBoccupprod As System.Windows.Forms.PictureBox
+    Friend WithEvents HPBoccupeser As System.Windows.Forms.PictureBox
+    Friend WithEvents HPBoccupab As System.Windows.Forms.PictureBox
+    Friend WithEvents CKBprod As System.Windows.Forms.CheckBox
+    Friend WithEvents CKBarte As System.Windows.Forms.CheckBox
+    Friend WithEvents TXBmq_prod As System.Windows.Forms.TextBox
+    Friend WithEvents TXBoccupProd As System.Windows.Forms.TextBox
+    Friend WithEvents CKBabit As System.Windows.Forms.CheckBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents TXBunitaProd As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    '	figura prof ARTE
+    Friend WithEvents TXBmq_arte As System.Windows.Forms.TextBox
+    Friend WithEvents TXBoccupArte As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+End Class
