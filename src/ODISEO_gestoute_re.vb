@@ -492,9 +492,9 @@ Public Class gestoute_re
 
         Dim eliminautente As DialogResult = MessageBox.Show("Eliminare l'utente selezionato?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
         If eliminautente = Windows.Forms.DialogResult.Yes Then
-            LoginForm3.Text = "Utente Regione"
+            LoginForm2.Text = "Utente Regione"
             Dim login_ANEG As DialogResult
-            login_ANEG = LoginForm3.ShowDialog()
+            login_ANEG = LoginForm2.ShowDialog()
             '-----------------------------LOGIN ADMIN----------
             If login_ANEG = Windows.Forms.DialogResult.OK Then ' apro login per l'autorizzazione
                 Dim ru As String = Me.TXBnome.Text
@@ -557,9 +557,9 @@ Public Class gestoute_re
 
         Dim modificautente As DialogResult = MessageBox.Show("Modificare l'utente selezionato?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
         If modificautente = Windows.Forms.DialogResult.Yes Then
-            LoginForm3.Text = "Utente Regione"
+            LoginForm2.Text = "Utente Regione"
             Dim login_ANEG As DialogResult
-            login_ANEG = LoginForm3.ShowDialog()
+            login_ANEG = LoginForm2.ShowDialog()
             '-----------------------------LOGIN ADMIN----------
             If login_ANEG = Windows.Forms.DialogResult.OK Then ' apro login per l'autorizzazione
                 Dim ru As String = Me.TXBnome.Text
@@ -681,8 +681,8 @@ Public Class ITextEvents
     End Sub
     Public Overrides Sub OnEndPage(ByVal writer As PdfWriter, ByVal document As Document)
         MyBase.OnEndPage(writer, document)
-        Dim baseFont As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.HELVETICA, 12, iTextSharp.text.Font.NORMAL, iTextSharp.text.BaseColor.BLACK)
-        Dim baseFontBig As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.HELVETICA, 12, iTextSharp.text.Font.BOLD, iTextSharp.text.BaseColor.BLACK)
+        Dim baseFont As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.HELVETICA, 12, iTextSharp.text.Font.NORMAL, iTextSharp.text.BaseColor.BLACK)
+        Dim baseFontBig As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.HELVETICA, 12, iTextSharp.text.Font.BOLD, iTextSharp.text.BaseColor.BLACK)
         Dim h As Single
         Dim headerTextTable As PdfPTable = New PdfPTable(3)
         Dim p1 As Phrase = New Phrase("Sample Header Here", baseFont)

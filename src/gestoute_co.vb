@@ -261,8 +261,8 @@ Public Class gestoute_co
 	Private Sub modifica()
 		Dim conferma As Boolean = MessageBox.Show("Modificare l'utente selezionato?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign) = DialogResult.Yes
 		If conferma Then
-			LoginForm3.Text = "Utente Comune"
-            If LoginForm3.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			LoginForm2.Text = "Utente Comune"
+            If LoginForm2.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
 				Dim nome As String = TXBnome.Text
 				Dim cognome As String = TXBcognome.Text
@@ -324,8 +324,8 @@ Public Class gestoute_co
 	Private Sub elimina()
 		Dim conferma As Boolean = MessageBox.Show("Eliminare l'utente selezionato?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign) = DialogResult.Yes
 		If conferma Then
-			LoginForm3.Text = "Utente Comune"
-            If LoginForm3.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+			LoginForm2.Text = "Utente Comune"
+            If LoginForm2.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 				Dim nome As String = TXBnome.Text
 				Dim cognome As String = TXBcognome.Text
 				Dim qualifica As String = TXBqualifica.Text
