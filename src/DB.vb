@@ -28,15 +28,15 @@ Public Class DB
         main.TSMGestioneDB.Enabled = True
     End Sub
 
-    Private Sub CMBregione_MouseClick(sender As Object, e As MouseEventArgs) Handles CMBregione.MouseClick
+    Private Sub CMBregione_MouseClick(sender As Object, e As EventArgs) Handles CMBregione.Click
         preregione()
     End Sub
 
-    Private Sub CMBprovincia_Mouseclick(sender As Object, e As EventArgs) Handles CMBprovincia.MouseClick
+    Private Sub CMBprovincia_Mouseclick(sender As Object, e As EventArgs) Handles CMBprovincia.Click
         preprovincia()
     End Sub
 
-    Private Sub CMBcomune_mouseclick(sender As Object, e As EventArgs) Handles CMBcomune.MouseClick
+    Private Sub CMBcomune_mouseclick(sender As Object, e As EventArgs) Handles CMBcomune.Click
         precomune()
     End Sub
 

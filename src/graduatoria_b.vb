@@ -40,15 +40,15 @@ Public Class graduatoria_b
     ''' <summary>
     ''' A click on ComboBox4 refills CMBregione, not ComboBox4.
     ''' </summary>
-    Private Sub CMBregione_MouseClick(sender As Object, e As MouseEventArgs) Handles CMBregione.MouseClick, ComboBox4.MouseClick
+    Private Sub CMBregione_MouseClick(sender As Object, e As EventArgs) Handles CMBregione.Click, ComboBox4.Click
         preregione()
     End Sub
 
-    Private Sub CMBprovincia_Mouseclick(sender As Object, e As EventArgs) Handles CMBprovincia.MouseClick
+    Private Sub CMBprovincia_Mouseclick(sender As Object, e As EventArgs) Handles CMBprovincia.Click
         preprovincia()
     End Sub
 
-    Private Sub CMBcomune_mouseclick(sender As Object, e As EventArgs) Handles CMBcomune.MouseClick
+    Private Sub CMBcomune_mouseclick(sender As Object, e As EventArgs) Handles CMBcomune.Click
         precomune()
     End Sub
 

@@ -58,7 +58,7 @@ Partial Public Class scheda_b
 
     End Sub
 
-    Private Sub CMBregione_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub CMBregione_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBregione.Click
         preregione()
     End Sub
 
@@ -104,7 +104,7 @@ Partial Public Class scheda_b
         cn.Close()
     End Sub
 
-    Private Sub CMBprovincia_Mouseclick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CMBprovincia_Mouseclick(ByVal sender As Object, ByVal e As EventArgs) Handles CMBprovincia.Click
         preprovincia()
     End Sub
 
@@ -144,7 +144,7 @@ Partial Public Class scheda_b
         cn.Close()
     End Sub
 
-    Private Sub CMBcomune_mouseclick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CMBcomune_mouseclick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBcomune.Click
         precomune()
     End Sub
 
@@ -182,7 +182,7 @@ Partial Public Class scheda_b
         cn.Close()
     End Sub
 
-    Private Sub CMBcomune_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CMBcomune_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMBcomune.SelectedIndexChanged
         preclass1()
         preclass2()
     End Sub

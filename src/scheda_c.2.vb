@@ -49,7 +49,7 @@ Partial Public Class scheda_c
         Connessione.Close() 'chiusura della connessione
     End Sub
 
-    Private Sub CMBcomune3_mouseclick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMBcomune3.MouseClick
+    Private Sub CMBcomune3_mouseclick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMBcomune3.Click
         ' The town list is reloaded on every click, so it always follows the province text at the
         ' time of the click.
         precomune3()

@@ -68,7 +68,7 @@ Partial Public Class scheda_c
         Me.Close()
     End Sub
 
-    Private Sub CMBregione_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CMBregione.MouseClick
+    Private Sub CMBregione_MouseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMBregione.Click
         ' mostra le regioni
         preregione()
     End Sub
@@ -312,13 +312,13 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub CMBprovincia_Mouseclick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBprovincia.MouseClick
+    Private Sub CMBprovincia_Mouseclick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBprovincia.Click
         'mostra le provincie
         preprovincia()
 
     End Sub
 
-    Private Sub CMBcomune_mouseclick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBcomune.MouseClick
+    Private Sub CMBcomune_mouseclick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBcomune.Click
         ' mostra i comuni
         precomune()
 
@@ -334,7 +334,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub CMBregione2_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBregione2.MouseClick
+    Private Sub CMBregione2_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBregione2.Click
         ' mostra le regioni
         preregione2()
     End Sub
@@ -381,7 +381,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub CMBprovincia2_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBprovincia2.MouseClick
+    Private Sub CMBprovincia2_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBprovincia2.Click
         'mostra le provincie
         preprovincia2()
     End Sub
@@ -423,7 +423,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub CMBcomune2_mouseclick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBcomune2.MouseClick
+    Private Sub CMBcomune2_mouseclick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBcomune2.Click
         ' mostra i comuni
         precomune2()
 
@@ -466,7 +466,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub CMBregione3_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBregione3.MouseClick
+    Private Sub CMBregione3_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBregione3.Click
         ' mostra le regioni
         preregione3()
     End Sub
@@ -508,7 +508,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub CMBprovincia3_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBprovincia3.MouseClick
+    Private Sub CMBprovincia3_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBprovincia3.Click
         'mostra le provincie
         preprovincia3()
     End Sub
