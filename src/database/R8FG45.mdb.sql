@@ -2,6 +2,7 @@
 -- Schema dello stand-in SQLite del file Access (vedi stubs/OleDb.vb); la build crea il file
 -- accanto al programma se manca.
 CREATE TABLE [DATI1] (
+    [ID] INTEGER PRIMARY KEY AUTOINCREMENT,  -- contatore di Access: inceptor_b e inceptor_c leggono codrich come seconda colonna
     [codrich] TEXT COLLATE NOCASE,
     [regin] TEXT COLLATE NOCASE,
     [provin] TEXT COLLATE NOCASE,
