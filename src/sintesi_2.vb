@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Window listing the requests that were not imported. sfilestr is the path BTTstampa opens after
-''' the report is built, and nothing in this class assigns it.
+''' the report is built; stampaPDF sets it to the PDF it writes.
 ''' </summary>
 Public Class sintesi_2
     Public sfilestr As String
@@ -59,6 +59,7 @@ Public Class sintesi_2
         ' FileMode.Create overwrites the file, so a second print for the same region on the same
         ' day replaces the earlier one.
         filePDF = path & "archivio_c\" & "Richieste non importate_" & main.TXBregione.Text & " - " & data_breve & ".pdf"
+        sfilestr = filePDF
         ' The writer must be attached before doc.Open so that the content goes into the file.
         Dim stampa As iTextSharp.text.pdf.PdfWriter = iTextSharp.text.pdf.PdfWriter.GetInstance(doc, New System.IO.FileStream(filePDF, System.IO.FileMode.Create))
 

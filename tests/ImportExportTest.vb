@@ -10,21 +10,13 @@ Public Class ImportExportTest
     <InlineData("b", "R8FG70.MDB")>
     <InlineData("c", "R8FG79.MDB")>
     Public Sub EsportaCopiaIlDatabaseDellaCategoriaNelFileScelto(lettera As String, file As String)
-        Finestre.Azzera()
-        BancaDati.Nuova()
-        Richiesta(file, "EXP-1", "Nome", "Rossi")
-        Dim esportato = Esporta(lettera)
+        Dim esportato = Prepara(lettera, file, {"EXP-1", "Nome", "Rossi"})
         Assert.Equal("Rossi", Codici(esportato, "Nome")("EXP-1"))
     End Sub
 
     <Fact>
     Public Sub ImportaBUnisceIlFileAlleRichiesteDelProgrammaColLaVersioneDelFile()
-        Finestre.Azzera()
-        BancaDati.Nuova()
-        Richiesta("R8FG70.MDB", "B-1", "Nome", "Dal file")
-        Richiesta("R8FG70.MDB", "B-2", "Nome", "Nuova")
-        Dim esportato = Esporta("b")
-        BancaDati.Nuova()
+        Dim esportato = Prepara("b", "R8FG70.MDB", {"B-1", "Nome", "Dal file"}, {"B-2", "Nome", "Nuova"})
         Richiesta("R8FG70.MDB", "B-1", "Nome", "Vecchia")
         Richiesta("R8FG70.MDB", "B-3", "Nome", "Locale")
 
@@ -35,12 +27,63 @@ Public Class ImportExportTest
         Assert.Equal("2", importa.TXBnew.Text)
         Assert.Equal("1", importa.TXBequa.Text)
         importa.BTTimporta.PerformClick()
+        VerificaUnione("R8FG70.MDB", "B", importa.TXBresid)
+        importa.Close()
+    End Sub
 
-        Dim nomi = Codici("R8FG70.MDB", "Nome")
-        Assert.Equal({"B-1", "B-2", "B-3"}, nomi.Keys.OrderBy(Function(c) c))
-        Assert.Equal("Dal file", nomi("B-1"))
-        Assert.Equal("3", importa.TXBresid.Text)
-        Assert.Empty(Messaggi)
+    <Fact>
+    Public Sub ImportaCUnisceIlFileAlleRichiesteDelProgrammaColLaVersioneDelFile()
+        Dim importa = ImportaC()
+        Assert.Equal({"1", "1", "1"}, {importa.TXBequa.Text, importa.TXBagg.Text, importa.TXBnon.Text})
+        VerificaUnione("R8FG79.MDB", "C", importa.TXBresid)
+        importa.Close()
+    End Sub
+
+    <Theory>
+    <InlineData("LNLugu", GetType(sintesi_3), "C-1", "Richieste uguali")>
+    <InlineData("LNLagg", GetType(sintesi), "C-1", "Richieste modificate")>
+    <InlineData("LNLimp", GetType(sintesi_2), "C-0", "Richieste non importate")>
+    Public Sub ImportaCElencaLeRichiesteUgualiModificateENonImportateEStampaLaLista(link As String, lista As Type, codice As String, pdf As String)
+        Dim importa = ImportaC()
+        ' Un LinkLabel di Mono non ha PerformClick: si alza l'evento che il clic alzerebbe.
+        Dim collegamento = Tutti(importa).OfType(Of LinkLabel)().Single(Function(l) l.Name = link)
+        Assert.True(collegamento.Enabled)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Invoke(collegamento, {New LinkLabelLinkClickedEventArgs(collegamento.Links(0))})
+        Dim sintesi = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType() Is lista)
+        Dim griglia = Tutti(sintesi).OfType(Of DataGridView)().Single()
+        Assert.Equal({codice}, griglia.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
+
+        Dim cartella = Path.Combine(Application.StartupPath, "archivio_c")
+        If Directory.Exists(cartella) Then Directory.Delete(cartella, True)
+        Tutti(sintesi).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).Single(Function(b) b.Name = "BTTstampa").PerformClick()
+        Dim stampato = Directory.GetFiles(cartella).Single()
+        Assert.StartsWith(pdf & "_", Path.GetFileName(stampato))
+        Assert.Contains(codice, TestoPdf(stampato))
+        sintesi.Close()
+        importa.Close()
+    End Sub
+
+    <Theory>
+    <InlineData("Rafforzamento_locale", 520, 20000)>
+    <InlineData("Miglioramento_sismico", 347, 30000)>
+    <InlineData("Demolizione_e_ricostruzione", 260, 40000)>
+    Public Sub ImportaCRicalcolaIPunteggiEPrendeQuelliDellInterventoScelto(scelta As String, punteggio As Double, importo As Double)
+        Dim importa = ImportaC("C-4", "scelta", scelta, "puntraff", "1", "puntmigl", "1", "puntdemol", "1", "punteggioscelto", 1, "interventoscelto", 1)
+        Assert.Equal({"520", "347", "260"}, {"puntraff", "puntmigl", "puntdemol"}.Select(Function(c) CStr(Codici("R8FG79.MDB", c)("C-4"))))
+        Assert.Equal(punteggio, Codici("R8FG79.MDB", "punteggioscelto")("C-4"))
+        Assert.Equal(importo, Codici("R8FG79.MDB", "interventoscelto")("C-4"))
+        importa.Close()
+    End Sub
+
+    <Theory>
+    <InlineData("raffeuro")>
+    <InlineData("migleuro")>
+    <InlineData("demoleuro")>
+    Public Sub ImportaCLasciaFuoriLaRichiestaConUnImportoZero(importo As String)
+        Dim importa = ImportaC("C-5", importo, "0")
+        Assert.False(Codici("R8FG79.MDB", "Nome").ContainsKey("C-5"))
+        Assert.Equal("2", importa.TXBnon.Text)
         importa.Close()
     End Sub
 
@@ -79,6 +122,50 @@ Public Class ImportExportTest
         Apri(Of main)(Sub(m) If lettera = "b" Then m.TSMEsporta_b.PerformClick() Else m.TSMEsporta_c.PerformClick())
         Assert.True(File.Exists(esportato))
         Return esportato
+    End Function
+
+    ''' <summary>Rifà i dati del programma con le richieste date (codice, poi coppie colonna,
+    ''' valore), le esporta con main in un file e rifà i dati vuoti; dà il percorso del file.</summary>
+    Private Shared Function Prepara(lettera As String, file As String, ParamArray richieste As Object()()) As String
+        Finestre.Azzera()
+        BancaDati.Nuova()
+        For Each r In richieste
+            Richiesta(file, CStr(r(0)), r.Skip(1).ToArray())
+        Next
+        Dim esportato = Esporta(lettera)
+        BancaDati.Nuova()
+        Return esportato
+    End Function
+
+    ''' <summary>Importa con inceptor_c, aperto da main, un file esportato con C-1 (già nel programma,
+    ''' col punteggio di rafforzamento da rifare), C-2 (nuova), C-0 (importo zero) e la richiesta
+    ''' data, nel programma che ha C-1 e C-3.</summary>
+    Private Shared Function ImportaC(ParamArray altra As Object()) As inceptor_c
+        Dim nelFile As Object()() = {New Object() {"C-1", "Nome", "Dal file", "puntraff", "1"}, New Object() {"C-2", "Nome", "Nuova"},
+                                     New Object() {"C-0", "Nome", "Senza importo", "raffeuro", "0"}}
+        Dim esportato = Prepara("c", "R8FG79.MDB", If(altra.Length > 0, nelFile.Concat({altra}).ToArray(), nelFile))
+        Richiesta("R8FG79.MDB", "C-1", "Nome", "Vecchia")
+        Richiesta("R8FG79.MDB", "C-3", "Nome", "Locale")
+        Dim importa As inceptor_c = Apri(Of inceptor_c)(Sub(m) m.TSMImporta_c.PerformClick())
+        Scegli(esportato)
+        importa.BTTsfoglia.PerformClick()
+        importa.BTTimporta.PerformClick()
+        Return importa
+    End Function
+
+    ''' <summary>Dopo l'importazione il file del programma ha le richieste 1, 2 e 3 della lettera, la 1
+    ''' con il nome che ha nel file importato, e la finestra ne conta 3, senza messaggi d'errore.</summary>
+    Private Shared Sub VerificaUnione(file As String, lettera As String, richieste As TextBox)
+        Dim nomi = Codici(file, "Nome")
+        Assert.Equal({lettera & "-1", lettera & "-2", lettera & "-3"}, nomi.Keys.OrderBy(Function(c) c))
+        Assert.Equal("Dal file", nomi(lettera & "-1"))
+        Assert.Equal("3", richieste.Text)
+        Assert.Empty(Messaggi)
+    End Sub
+
+    ''' <summary>Il contenuto della prima pagina del PDF, dove le scritte stanno in chiaro.</summary>
+    Private Shared Function TestoPdf(file As String) As String
+        Return Text.Encoding.ASCII.GetString(New iTextSharp.text.pdf.PdfReader(file).GetPageContent(1))
     End Function
 
     ''' <summary>I valori di una richiesta lettera c) che le schede salvano: danno 0,2, due
