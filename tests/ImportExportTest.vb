@@ -55,11 +55,9 @@ Public Class ImportExportTest
         Assert.Equal({codice}, griglia.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
 
         Dim cartella = Path.Combine(Application.StartupPath, "archivio_c")
-        If Directory.Exists(cartella) Then Directory.Delete(cartella, True)
+        If Directory.Exists(cartella) Then Array.ForEach(Directory.GetFiles(cartella, pdf & "_*"), AddressOf File.Delete)
         Tutti(sintesi).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).Single(Function(b) b.Name = "BTTstampa").PerformClick()
-        Dim stampato = Directory.GetFiles(cartella).Single()
-        Assert.StartsWith(pdf & "_", Path.GetFileName(stampato))
-        Assert.Contains(codice, TestoPdf(stampato))
+        Assert.Contains(codice, TestoPdf(Directory.GetFiles(cartella, pdf & "_*").Single()))
         sintesi.Close()
         importa.Close()
     End Sub
