@@ -369,14 +369,14 @@ Public Class graduatoria_b
         Dim v As String
         Dim z As String
         For i = 0 To DTGrichieste.Rows.Count - 1
-            ' Reads grid columns 0, 3, 4, 5, 6, 7 and 8. Columns 1, 2 and 9 are not printed.
+            ' Reads grid columns 0, 3, 4, 5, 7, 8 and 9. Columns 1, 2 and 6 are not printed.
             x = CStr(DTGrichieste(0, i).FormattedValue)
             y = CStr(DTGrichieste(3, i).FormattedValue)
             z = CStr(DTGrichieste(4, i).FormattedValue)
             t = CStr(DTGrichieste(5, i).FormattedValue)
-            w = CStr(DTGrichieste(6, i).FormattedValue)
-            u = CStr(DTGrichieste(7, i).FormattedValue)
-            v = CStr(DTGrichieste(8, i).FormattedValue)
+            w = CStr(DTGrichieste(7, i).FormattedValue)
+            u = CStr(DTGrichieste(8, i).FormattedValue)
+            v = CStr(DTGrichieste(9, i).FormattedValue)
 
             ' Each grid row is added as its own one-row table. Page breaks fall between rows, and
             ' the column headings appear only once, at the start.
@@ -879,10 +879,6 @@ Public Class graduatoria_b
         Else
             If Tasto > 57 Then Tasto = 0
         End If
-
-        ' A comma is entered as a dot, so the box always holds '.' as its decimal mark when CDbl
-        ' parses it.
-        If e.KeyChar = "," Then Tasto = 46
 
         e.KeyChar = Chr(Tasto)
 

@@ -896,11 +896,6 @@ Public Class graduatoria_c
         ElseIf mioCara > 57 Then
             mioCara = 0
         End If
-        If e.KeyChar = "," Then
-            ' A comma is turned into a period before it reaches the box, so the budget text only
-            ' ever holds periods as separators.
-            mioCara = 46
-        End If
         e.KeyChar = Chr(mioCara)
     End Sub
 
