@@ -555,6 +555,7 @@ Public Class graduatoria_b
             Dim contributo As Double = CDbl(TXBcontributo.Text)
             cancella_selezione()
             sommacontributo()
+            DTGrichieste.Refresh() ' Mono does not repaint a row whose colour changed.
 
         Catch ex As Exception
             MessageBox.Show("Inserire il contributo regionale")

@@ -446,6 +446,7 @@ Public Class graduatoria_c
             contributot = CDbl(TXBcontributo.Text)
             cancella_selezione()
             sommacontributo()
+            DTGrichieste.Refresh() ' Mono does not repaint a row whose colour changed.
 
         Catch Eccezione As Exception
             MessageBox.Show("Inserire il contributo regionale")

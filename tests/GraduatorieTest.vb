@@ -50,9 +50,13 @@ Public Class GraduatorieTest
                 Dim casella = Controllo(Of TextBox)(f, "TXBcontributo")
                 Digita(casella, budget)
                 Assert.Equal(budget, casella.Text)
+                Dim griglia = Controllo(Of DataGridView)(f, "DTGrichieste")
+                Dim ridisegnata = False
+                AddHandler griglia.Invalidated, Sub() ridisegnata = True
                 Voce(f, "BTTammessi").PerformClick()
                 Attendi()
-                Dim righe = Controllo(Of DataGridView)(f, "DTGrichieste").Rows.Cast(Of DataGridViewRow)()
+                If messaggio = "" Then Assert.True(ridisegnata)
+                Dim righe = griglia.Rows.Cast(Of DataGridViewRow)()
                 Assert.Equal(segnate, String.Join(" ", righe.Where(Function(r) r.DefaultCellStyle.BackColor = Color.CornflowerBlue).Select(Function(r) CStr(r.Cells(0).Value))))
                 Assert.Equal(messaggio, String.Join("", Messaggi))
             End Sub)
