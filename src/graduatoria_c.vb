@@ -446,6 +446,7 @@ Public Class graduatoria_c
             contributot = CDbl(TXBcontributo.Text)
             cancella_selezione()
             sommacontributo()
+            DTGrichieste.Refresh() ' Mono does not repaint a row whose colour changed.
 
         Catch Eccezione As Exception
             MessageBox.Show("Inserire il contributo regionale")
@@ -895,11 +896,6 @@ Public Class graduatoria_c
             mioCara = 0
         ElseIf mioCara > 57 Then
             mioCara = 0
-        End If
-        If e.KeyChar = "," Then
-            ' A comma is turned into a period before it reaches the box, so the budget text only
-            ' ever holds periods as separators.
-            mioCara = 46
         End If
         e.KeyChar = Chr(mioCara)
     End Sub
