@@ -168,7 +168,7 @@ Partial Public Class scheda_b
     Private Sub RBTmigl_CheckedChanged(sender As Object, e As EventArgs) Handles RBTmigl.CheckedChanged
         intervento = "M"
     End Sub
-    Private Sub RBTdem_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RBTdem_CheckedChanged(sender As Object, e As EventArgs) Handles RBTdemo.CheckedChanged
         intervento = "D"
     End Sub
     ''' <summary>

@@ -71,7 +71,7 @@ Partial Public Class scheda_b
         TBCdatigenerali.SelectedIndex = 2
     End Sub
 
-    Private Sub TXBcf_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TXBcf_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXBcf.TextChanged
         controlloCF()
     End Sub
 
@@ -256,19 +256,19 @@ Partial Public Class scheda_b
         TXBimporto.Text = contrib_tot
     End Sub
 
-    Private Sub IPB_1_Click(sender As Object, e As EventArgs)
+    Private Sub IPB_1_Click(sender As Object, e As EventArgs) Handles IPB_1.Click
         MessageBox.Show("Il volume va inteso come superficie in pianta dell’edificio per l’altezza media in gronda")
     End Sub
-    Private Sub IPB_2_Click(sender As Object, e As EventArgs)
+    Private Sub IPB_2_Click(sender As Object, e As EventArgs) Handles IPB_2.Click
         nota_5.Show()
     End Sub
-    Private Sub IPB_4_Click(sender As Object, e As EventArgs)
+    Private Sub IPB_4_Click(sender As Object, e As EventArgs) Handles IPB_4.Click
         nota_1.Show()
     End Sub
-    Private Sub IPB_5_Click(sender As Object, e As EventArgs)
+    Private Sub IPB_5_Click(sender As Object, e As EventArgs) Handles IPB_5.Click
         nota_2.Show()
     End Sub
-    Private Sub IPB_6_Click(sender As Object, e As EventArgs)
+    Private Sub IPB_6_Click(sender As Object, e As EventArgs) Handles IPB_6.Click
         nota_3.Show()
     End Sub
 
@@ -279,14 +279,14 @@ Partial Public Class scheda_b
     Private Sub GRBinterv_Enter(sender As Object, e As EventArgs) Handles GRBinterv.Enter
         GRBdenom.Enabled = True
     End Sub
-    Private Sub GRBdenom_Enter(sender As Object, e As EventArgs)
+    Private Sub GRBdenom_Enter(sender As Object, e As EventArgs) Handles GRBdenom.Enter
         GRBubicaz.Enabled = True
     End Sub
     Private Sub GRBubicaz_Enter(sender As Object, e As EventArgs) Handles GRBubicaz.Enter
         GRBcoordin.Enabled = True
     End Sub
 
-    Private Sub CKBdich_9_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CKBdich_9_CheckedChanged(sender As Object, e As EventArgs) Handles CKBdich_9.CheckedChanged
         If CKBdich_9.Checked = True Then
             ' The co-financing field can only be edited while declaration 9 is ticked.
             TXBpercofinan.Enabled = True
@@ -295,7 +295,7 @@ Partial Public Class scheda_b
         End If
     End Sub
 
-    Private Sub TXBindice_Keypress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TXBindice_Keypress(sender As Object, e As KeyPressEventArgs) Handles TXBindice.KeyPress
         Dim c As Short = Asc(e.KeyChar)
         ' Only digits, backspace, character 24, "." and "," pass this test. Anything above "9" is
         ' dropped on the next line.
@@ -308,7 +308,7 @@ Partial Public Class scheda_b
         ' A null character inserts nothing, so a rejected key is discarded.
         e.KeyChar = Chr(c)
     End Sub
-    Private Sub TXBvolume_Keypress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TXBvolume_Keypress(sender As Object, e As KeyPressEventArgs) Handles TXBvolume.KeyPress
         Dim c As Short = Asc(e.KeyChar)
         If c < Keys.D0 And c <> 24 And c <> Keys.Back And e.KeyChar <> "." And e.KeyChar <> "," Then c = 0
         If c > Keys.D9 Then c = 0
@@ -317,7 +317,7 @@ Partial Public Class scheda_b
         If c = 44 And TXBvolume.Text.IndexOf(",") > 0 Then c = 0
         e.KeyChar = Chr(c)
     End Sub
-    Private Sub TXBsuperficie_Keypress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TXBsuperficie_Keypress(sender As Object, e As KeyPressEventArgs) Handles TXBsuperficie.KeyPress
         Dim c As Short = Asc(e.KeyChar)
         If c < Keys.D0 And c <> 24 And c <> Keys.Back And e.KeyChar <> "." And e.KeyChar <> "," Then c = 0
         If c > Keys.D9 Then c = 0
@@ -326,7 +326,7 @@ Partial Public Class scheda_b
         If c = 44 And TXBsuperficie.Text.IndexOf(",") > 0 Then c = 0
         e.KeyChar = Chr(c)
     End Sub
-    Private Sub TXBpercofinan_Keypress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TXBpercofinan_Keypress(sender As Object, e As KeyPressEventArgs) Handles TXBpercofinan.KeyPress
         Dim c As Short = Asc(e.KeyChar)
         If c < Keys.D0 And c <> 24 And c <> Keys.Back And e.KeyChar <> "." And e.KeyChar <> "," Then c = 0
         If c > Keys.D9 Then c = 0
@@ -335,22 +335,22 @@ Partial Public Class scheda_b
         e.KeyChar = Chr(c)
     End Sub
 
-    Private Sub TXBvolume_Click(sender As Object, e As EventArgs)
+    Private Sub TXBvolume_Click(sender As Object, e As EventArgs) Handles TXBvolume.Click
         TXBvolume.Text = ""
     End Sub
-    Private Sub TXBvolume_LostFocus(sender As Object, e As EventArgs)
+    Private Sub TXBvolume_LostFocus(sender As Object, e As EventArgs) Handles TXBvolume.LostFocus
         ' The "0" placeholder must be restored because the step check and the grant formula
         ' compare this text to "0" to tell volume from surface.
         If TXBvolume.Text = "" Then TXBvolume.Text = "0"
     End Sub
-    Private Sub TXBsuperficie_Click(sender As Object, e As EventArgs)
+    Private Sub TXBsuperficie_Click(sender As Object, e As EventArgs) Handles TXBsuperficie.Click
         TXBsuperficie.Text = ""
     End Sub
-    Private Sub TXBsuperficie_LostFocus(sender As Object, e As EventArgs)
+    Private Sub TXBsuperficie_LostFocus(sender As Object, e As EventArgs) Handles TXBsuperficie.LostFocus
         ' The same "0" placeholder rule as for the volume applies here.
         If TXBsuperficie.Text = "" Then TXBsuperficie.Text = "0"
     End Sub
-    Private Sub TXBpercofinan_LostFocus(sender As Object, e As EventArgs)
+    Private Sub TXBpercofinan_LostFocus(sender As Object, e As EventArgs) Handles TXBpercofinan.LostFocus
         If TXBpercofinan.Text = "" Then TXBpercofinan.Text = "0"
     End Sub
 
