@@ -127,7 +127,7 @@ Namespace Global.System.Data.OleDb
             End Using
             For Each colonna In colonne
                 Dim nuovi As New List(Of KeyValuePair(Of Long, Object))
-                Using leggi As New SqliteCommand("SELECT rowid, [" & colonna.Key & "] FROM [" & tabella & "] WHERE typeof([" & colonna.Key & "]) = 'text' AND NOT [" & colonna.Key & "] GLOB '[0-9][0-9][0-9][0-9]-*'", connessione.Sqlite)
+                Using leggi As New SqliteCommand("SELECT rowid, CAST([" & colonna.Key & "] AS TEXT) FROM [" & tabella & "] WHERE typeof([" & colonna.Key & "]) = 'text' AND NOT [" & colonna.Key & "] GLOB '[0-9][0-9][0-9][0-9]-*'", connessione.Sqlite)
                     Using r = leggi.ExecuteReader()
                         While r.Read()
                             Dim testo = CStr(r.GetValue(1)).Trim()
