@@ -34,9 +34,11 @@ Partial Public Class scheda_b
         ' The file is named only by the request number. Printing the same number again replaces
         ' the earlier PDF, because FileMode.Create truncates an existing file.
         sfilestr = sFilePath + "\" + TXBcodice.Text + ".pdf"
-        ' Nothing closes this stream until document.Close at the end. If any step in between
+        ' This iTextSharp does not close the stream at document.Close, so it is closed at the end;
+        ' a file left open could not be written again (Stampa after Salva). If any step in between
         ' throws, the file stays open and holds a partial PDF.
-        PdfWriter.GetInstance(document, New FileStream(sfilestr, FileMode.Create))
+        Dim flusso As New FileStream(sfilestr, FileMode.Create)
+        PdfWriter.GetInstance(document, flusso)
 
         ' The writer must be attached by GetInstance before Open, or the content added below goes
         ' nowhere.
@@ -545,8 +547,9 @@ Partial Public Class scheda_b
         document.Add(New Paragraph("   "))
         document.Add(New Paragraph("_____________________________________"))
 
-        ' Close writes the end of the PDF and releases the file. A document left unclosed cannot
-        ' be opened by a reader.
+        ' Close writes the end of the PDF, and flusso.Close releases the file. A document left
+        ' unclosed cannot be opened by a reader.
         document.Close()
+        flusso.Close()
     End Sub
 End Class
