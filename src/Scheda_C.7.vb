@@ -182,21 +182,19 @@ Partial Public Class scheda_c
         calcolaPunt()
     End Sub
     ''' <summary>
-    ''' These arrays are used with indexes 1 to 3 only, and index 0 is ignored. They must be
-    ''' allocated to at least that size before the contribution tab is entered, or indexing them
-    ''' throws NullReferenceException.
+    ''' These arrays are used with indexes 1 to 3 only, and index 0 is ignored.
     ''' </summary>
-    Public conttot() As Single
-    Public hconttot_2(,) As Single
-    Public conttot_2() As Double
-    Public punteggio() As Integer
-    Public unita() As Integer
-    Public noccup() As Integer
+    Public conttot(3) As Single
+    Public hconttot_2(3, 3) As Single
+    Public conttot_2(3) As Double
+    Public punteggio(3) As Integer
+    Public unita(3) As Integer
+    Public noccup(3) As Integer
     Public tipologia As String
     Public epoca As Integer
-    Public eta() As Integer
+    Public eta(3) As Integer
     Public alfv, alfs, alfo As Single
-    Public Fact() As Double
+    Public Fact(3) As Double
 
     ''' <summary>
     ''' Computes the grant for the three interventions, in the order of the output boxes contraff,
@@ -347,7 +345,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub TXBmq_abit_TextChanged(sender As Object, e As System.EventArgs) Handles TXBmq_prod.TextChanged, TXBmq_arte.TextChanged
+    Private Sub TXBmq_abit_TextChanged(sender As Object, e As System.EventArgs) Handles TXBmq_abit.TextChanged, TXBmq_prod.TextChanged, TXBmq_arte.TextChanged
         Dim sup1, sup2, sup3 As Single
         ' Val reads only a period as decimal separator, whatever the culture, so the comma typed
         ' in the area boxes is swapped for a period first. For example, "12,5" becomes 12.5. Val
@@ -375,7 +373,7 @@ Partial Public Class scheda_c
         End If
     End Sub
 
-    Private Sub TXBunitaAbit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TXBunitaAbit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBunitaAbit.GotFocus
 
         If TXBunitaAbit.Text = "0" Then
             TXBunitaAbit.Text = ""
@@ -384,7 +382,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub TXBunitaAbit_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TXBunitaAbit_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBunitaAbit.LostFocus
 
         If TXBunitaAbit.Text = "" Then
             TXBunitaAbit.Text = "0"
@@ -392,7 +390,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub TXBunitaArte_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TXBunitaArte_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBunitaArte.GotFocus
 
         If TXBunitaArte.Text = "0" Then
             TXBunitaArte.Text = ""
@@ -401,7 +399,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub TXBunitaArte_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TXBunitaArte_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBunitaArte.LostFocus
 
         If TXBunitaArte.Text = "" Then
             TXBunitaArte.Text = "0"
@@ -425,7 +423,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub TXBoccupAbit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TXBoccupAbit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBoccupAbit.GotFocus
 
         If TXBoccupAbit.Text = "0" Then
             TXBoccupAbit.Text = ""
@@ -434,7 +432,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub TXBoccupAbit_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TXBoccupAbit_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBoccupAbit.LostFocus
 
         If TXBoccupAbit.Text = "" Then
             TXBoccupAbit.Text = "0"
@@ -476,7 +474,7 @@ Partial Public Class scheda_c
     End Sub
 
 
-    Private Sub TXBmq_abit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TXBmq_abit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBmq_abit.GotFocus
 
         If TXBmq_abit.Text = "0" Then
             TXBmq_abit.Text = ""
@@ -485,7 +483,7 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub TXBmq_abit_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TXBmq_abit_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBmq_abit.LostFocus
 
         If TXBmq_abit.Text = "" Then
             TXBmq_abit.Text = "0"
@@ -532,7 +530,7 @@ Partial Public Class scheda_c
     ''' and Ctrl+V, codes 3 and 22, fall below 48 and are discarded too. No comma is allowed here,
     ''' unlike the area boxes.
     ''' </summary>
-    Private Sub TXBunitaAbit_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBannoreal.KeyPress, TXBoccupProd.KeyPress, TXBunitaProd.KeyPress, TXBoccupArte.KeyPress
+    Private Sub TXBunitaAbit_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBannoreal.KeyPress, TXBoccupProd.KeyPress, TXBunitaProd.KeyPress, TXBoccupArte.KeyPress, TXBunitaAbit.KeyPress, TXBunitaArte.KeyPress, TXBoccupAbit.KeyPress
 
         Dim ik_ascii As Short
 
@@ -554,7 +552,7 @@ Partial Public Class scheda_c
     ''' Same filter as the integer boxes plus the comma, the decimal separator the area boxes
     ''' accept.
     ''' </summary>
-    Private Sub TXBmq_abit_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TXBmq_abit_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBmq_abit.KeyPress
 
         Dim ik_ascii As Short
 

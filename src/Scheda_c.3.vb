@@ -247,7 +247,7 @@ Partial Public Class scheda_c
         nota_4.Show()
     End Sub
 
-    Private Sub IPBvar_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub IPBvar_Click(sender As System.Object, e As System.EventArgs) Handles IPBvar.Click
         nota_6.Show()
     End Sub
 

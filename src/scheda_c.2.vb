@@ -373,7 +373,8 @@ Partial Public Class scheda_c
 
     End Sub
 
-    Private Sub RBTdem1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RBTdem1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles RBTdem.CheckedChanged
 
         intervento = "D"
 

@@ -28,9 +28,10 @@ Partial Public Class scheda_c
 
         ' FileMode.Create replaces any earlier file for the same town and code, so generating
         ' again overwrites the previous form. The writer must be attached before Open so that
-        ' everything added afterwards goes to this file. Closing the document also closes this
-        ' stream.
-        PdfWriter.GetInstance(myDoc, New FileStream(sfilestr, FileMode.Create))
+        ' everything added afterwards goes to this file. Closing the document does not close this
+        ' stream (iTextSharp.LGPLv2.Core), so it is closed after the document.
+        Dim flusso As New FileStream(sfilestr, FileMode.Create)
+        PdfWriter.GetInstance(myDoc, flusso)
         ' Content can be added only after Open; calling Add on a document that is not open throws.
         myDoc.Open()
 
@@ -1727,6 +1728,7 @@ Partial Public Class scheda_c
         ' Close writes out the last page and finishes the file. Until it runs, the PDF on disk is
         ' incomplete and the stream stays open.
         myDoc.Close()
+        flusso.Close()
 
 
     End Sub

@@ -130,7 +130,7 @@ Namespace Global.System.Data.OleDb
                 Using leggi As New SqliteCommand("SELECT rowid, [" & colonna.Key & "] FROM [" & tabella & "] WHERE typeof([" & colonna.Key & "]) = 'text' AND NOT [" & colonna.Key & "] GLOB '[0-9][0-9][0-9][0-9]-*'", connessione.Sqlite)
                     Using r = leggi.ExecuteReader()
                         While r.Read()
-                            Dim testo = CStr(r.GetValue(1)).Trim()
+                            Dim testo = r.GetString(1).Trim()
                             Dim data As Date, numero As Double
                             If testo = "" Then
                                 nuovi.Add(New KeyValuePair(Of Long, Object)(r.GetInt64(0), DBNull.Value))
