@@ -63,7 +63,7 @@ Public Class SchedaCTest
     ''' chiusa col suo pulsante; cambi ("controllo=valore") si applicano nella scheda del
     ''' controllo, dopo i valori validi.</summary>
     Private Shared Function Compila(fino As Integer, ParamArray cambi As String()) As scheda_c
-        If Application.OpenForms.OfType(Of main)().Count() = 0 Then Entra()
+        If Not WindowsApplication1.My.MyProject.Forms.main.Visible Then Entra()
         WindowsApplication1.My.MyProject.Forms.main.TSMApri_c.PerformClick()
         Dim s = Ultima(Of scheda_c)()
         For i = 0 To fino
