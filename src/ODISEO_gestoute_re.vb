@@ -16,7 +16,7 @@ Public Class gestoute_re
         '******** Data fissa di inserimento account regione ***********
         Dim dd As Date
         dd = Date.Now.Date
-        DTBin.Text = dd
+        DTBin.Value = dd
         crea = Me.Text
         DButenza()
     End Sub

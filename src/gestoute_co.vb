@@ -7,7 +7,7 @@ Public Class gestoute_co
 	Public gestione As Form
 	Private Sub gestoute_co_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 		Dim tday As Date = DateTime.Now.Date
-		DTBin.Text = tday
+		DTBin.Value = tday
 		crea = Text
 		DButenza()
 	End Sub

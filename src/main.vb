@@ -164,11 +164,11 @@ Public Class main
             TSBLogin.Enabled = "True"
             TSBRegioneLO.Enabled = "True"
 
-            ' The fields are reset to a single space, not to "". TXBcomune is not cleared here,
-            ' unlike in the comune logout.
+            ' Region and province are reset to a single space. The comune is emptied, because
+            ' every regional test in this class is TXBcomune.Text = "".
             TXBregione.Text = " "
             TXBprovincia.Text = " "
-            TXBcomune.Text = " "
+            TXBcomune.Text = ""
             TSMLogoutC.Enabled = "False"
             TSBLogout.Enabled = "False"
         End If
@@ -319,7 +319,7 @@ Public Class main
 
             TXBregione.Text = " "
             TXBprovincia.Text = " "
-            TXBcomune.Text = " "
+            TXBcomune.Text = ""
             TSBLogout.Enabled = "False"
             TSMLogoutC.Enabled = "False"
         End If
@@ -337,8 +337,8 @@ Public Class main
 
     Private Sub TSMApri_b_Click(sender As Object, e As EventArgs) Handles TSMApri_b.Click
 
-        ' The regional test is an exact match on "". A text box holding a single space, as the
-        ' logout handlers leave it, counts as a comune user here.
+        ' The regional test is an exact match on "". Only a comune login fills TXBcomune; the
+        ' comune logout empties it again.
         If TXBcomune.Text = "" Then 'utentre regionale
             apri_nuova_b_regione()
             disabilita()
