@@ -79,6 +79,21 @@ Public Class UtentiTest
     End Sub
 
     <Theory>
+    <InlineData("R", "utenze_regionali", "Calabria")>
+    <InlineData("C", "utenze_comunali", "Rende")>
+    Public Sub StampaScriveLElencoInPdf(ente As String, cartella As String, admin As String)
+        Avvia()
+        Try
+            Dim pdf = Path.GetFullPath(Path.Combine(cartella, "UTENZE " & admin & " - " & Date.Today.ToString("dd-MM-yyyy") & ".pdf"))
+            File.Delete(pdf)
+            Di(Utenze(ente), "BTTstampa2").PerformClick()
+            Assert.True(File.Exists(pdf))
+        Finally
+            Chiudi()
+        End Try
+    End Sub
+
+    <Theory>
     <InlineData("R", "TXBcf", "", "Inserire i dati mancanti")>
     <InlineData("C", "TXBprovi", "", "Inserire i dati mancanti")>
     <InlineData("R", "TXBlogin", "mrossi", "Il login scelto è già in uso")>
