@@ -1,7 +1,6 @@
 ' Gli elenchi di regioni, province e comuni si riempiono al clic sulla casella, su Mono come su
 ' Windows: i test fanno entrare un utente regionale dal menu di main, aprono la finestra come
 ' main la apre e fanno clic sulle caselle con OnClick, che passa per le clausole Handles.
-Imports System.Reflection
 Imports Mono.Data.Sqlite
 
 Public Class ElenchiTest
@@ -14,11 +13,11 @@ Public Class ElenchiTest
         Attendi()
         Dim elenco = Application.OpenForms.OfType(Of DB)().Single()
         Try
-            Clic(elenco.CMBprovincia)
+            Solleva(elenco.CMBprovincia, "OnClick", EventArgs.Empty)
             Assert.Equal({"Catanzaro", "Cosenza"}, elenco.CMBprovincia.Items.Cast(Of String)())
 
             elenco.CMBprovincia.SelectedItem = "Cosenza"
-            Clic(elenco.CMBcomune)
+            Solleva(elenco.CMBcomune, "OnClick", EventArgs.Empty)
             Assert.Equal({"Acri", "Rende"}, elenco.CMBcomune.Items.Cast(Of String)())
             Assert.Empty(Messaggi)
         Finally
@@ -35,9 +34,9 @@ Public Class ElenchiTest
         Dim scheda = Application.OpenForms.OfType(Of scheda_b)().Single()
         Try
             Assert.False(scheda.GRBdatiper.Enabled)
-            Clic(scheda.CMBprovincia)
+            Solleva(scheda.CMBprovincia, "OnClick", EventArgs.Empty)
             scheda.CMBprovincia.SelectedItem = "Salerno"
-            Clic(scheda.CMBcomune)
+            Solleva(scheda.CMBcomune, "OnClick", EventArgs.Empty)
             Assert.Equal({"Amalfi", "Eboli"}, scheda.CMBcomune.Items.Cast(Of String)())
             scheda.CMBcomune.SelectedItem = "Amalfi"
 
@@ -74,10 +73,5 @@ Public Class ElenchiTest
         principale.TSMLoginR.PerformClick()
         Assert.Equal(regione, principale.TXBregione.Text)
         Assert.Equal("", principale.TXBcomune.Text)
-    End Sub
-
-    ''' <summary>Un clic sulla casella come lo dà il controllo: OnClick alza l'evento Click.</summary>
-    Private Shared Sub Clic(casella As ComboBox)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(casella, {EventArgs.Empty})
     End Sub
 End Class

@@ -36,6 +36,12 @@ Public Module Finestre
         End While
     End Sub
 
+    ''' <summary>Alza l'evento del controllo come lo alzano il suo clic o il suo tasto, chiamando il
+    ''' metodo protetto On... (Mono sotto Xvfb non riceve né mouse né SendKeys).</summary>
+    Public Sub Solleva(controllo As Control, metodo As String, e As EventArgs)
+        controllo.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(controllo, {e})
+    End Sub
+
     Private Sub orologio_Tick(sender As Object, e As EventArgs) Handles orologio.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible Then Continue For

@@ -48,8 +48,7 @@ Public Class ImportExportTest
         ' Un LinkLabel di Mono non ha PerformClick: si alza l'evento che il clic alzerebbe.
         Dim collegamento = Tutti(importa).OfType(Of LinkLabel)().Single(Function(l) l.Name = link)
         Assert.True(collegamento.Enabled)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
-            Invoke(collegamento, {New LinkLabelLinkClickedEventArgs(collegamento.Links(0))})
+        Solleva(collegamento, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(collegamento.Links(0)))
         Dim sintesi = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType() Is lista)
         Dim griglia = Tutti(sintesi).OfType(Of DataGridView)().Single()
         Assert.Equal({codice}, griglia.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))

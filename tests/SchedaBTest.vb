@@ -1,7 +1,6 @@
 ' Richieste lettera b): scheda_b e DB "Interventi lettera b)" aperti dai menu di main, dopo il login
 ' di un utente comunale (Rende, Cosenza, Calabria) o regionale (Calabria) fatto con LoginForm2.
 Imports System.IO
-Imports System.Reflection
 
 Public Class SchedaBTest
     Implements IDisposable
@@ -296,12 +295,6 @@ Public Class SchedaBTest
     Private Sub Entra(controllo As Control)
         controllo.Focus()
         Application.DoEvents()
-    End Sub
-
-    ''' <summary>Solleva l'evento del controllo come fa il suo clic o tasto (Mono sotto Xvfb non ne
-    ''' riceve dal mouse né da SendKeys).</summary>
-    Private Sub Solleva(controllo As Control, metodo As String, e As EventArgs)
-        controllo.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(controllo, {e})
     End Sub
 
     Private Function Tasto(casella As TextBox, c As Char) As Char

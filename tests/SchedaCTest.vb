@@ -3,7 +3,6 @@
 ' controlli delle quattro schede, l'anno e la sua epoca, la classificazione del comune, i
 ' contributi e i punteggi).
 Imports System.IO
-Imports System.Reflection
 Imports System.Text
 Imports iTextSharp.text.pdf
 
@@ -105,18 +104,16 @@ Public Class SchedaCTest
     ''' CellClick (OnCellClick è protetto: lo si chiama per riflessione).</summary>
     Private Shared Sub CliccaCella(griglia As DataGridView, colonna As Integer, riga As Integer)
         griglia.CurrentCell = griglia(colonna, riga)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).
-            Invoke(griglia, {New DataGridViewCellEventArgs(colonna, riga)})
+        Solleva(griglia, "OnCellClick", New DataGridViewCellEventArgs(colonna, riga))
     End Sub
 
     ''' <summary>I tasti battuti nella casella: ognuno passa per il suo KeyPress (SendKeys non
     ''' arriva alla finestra sotto Xvfb senza window manager; OnKeyPress è protetto: lo si chiama
     ''' per riflessione) e, se non scartato, va in coda al testo come lo mette la TextBox.</summary>
     Private Shared Sub Digita(casella As Control, tasti As String)
-        Dim premi = GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic)
         For Each tasto In tasti
             Dim e As New KeyPressEventArgs(tasto)
-            premi.Invoke(casella, {e})
+            Solleva(casella, "OnKeyPress", e)
             If e.KeyChar <> ChrW(0) Then CType(casella, TextBox).AppendText(e.KeyChar)
         Next
     End Sub

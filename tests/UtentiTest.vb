@@ -206,6 +206,6 @@ Public Class UtentiTest
     Private Shared Sub Scegli(g As Form, login As String)
         Dim griglia As DataGridView = Di(g, "DTGutenti")
         griglia.CurrentCell = griglia.Rows.Cast(Of DataGridViewRow)().First(Function(r) login.Equals(r.Cells("login").Value)).Cells(0)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(griglia, {EventArgs.Empty})
+        Solleva(griglia, "OnClick", EventArgs.Empty)
     End Sub
 End Class
