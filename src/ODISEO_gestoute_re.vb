@@ -272,7 +272,10 @@ Public Class gestoute_re
         Dim PDFfilename As String
         PDFpath = Path.GetFullPath("utenze_regionali")
         PDFfilename = PDFpath & "\UTENZE " & TLSnomeutente.Text & " - " & TodayD & ".pdf"
-        PdfWriter.GetInstance(document, New FileStream(PDFfilename, FileMode.Create))
+        ' This iTextSharp does not close the stream at document.Close, so it is closed after it;
+        ' a file left open could not be written again by a second Stampa.
+        Dim flusso As New FileStream(PDFfilename, FileMode.Create)
+        PdfWriter.GetInstance(document, flusso)
 
         document.Open()
         'inserimento data e ora + nome regione
@@ -447,6 +450,7 @@ Public Class gestoute_re
         Next
 
         document.Close()
+        flusso.Close()
         Process.Start(PDFfilename)
     End Sub
 #End Region

@@ -419,7 +419,10 @@ Public Class gestoute_co
 		Dim mypaht As String = System.IO.Path.GetFullPath("utenze_comunali")
 		Dim myFilePDF As String
 		myFilePDF = mypaht & "\" & "UTENZE " & TLSnomeutente.Text & " - " & data & ".pdf"
-        PdfWriter.GetInstance(doc2, New FileStream(myFilePDF, FileMode.Create))
+        ' This iTextSharp does not close the stream at document.Close, so it is closed after it;
+        ' a file left open could not be written again by a second Stampa.
+        Dim flusso As New FileStream(myFilePDF, FileMode.Create)
+        PdfWriter.GetInstance(doc2, flusso)
 
         'APERTURA
         doc2.Open()
@@ -590,6 +593,7 @@ Public Class gestoute_co
 		Next
 		' CHIUSURA DEL DOC
 		doc2.Close()
+		flusso.Close()
 		Process.Start(myFilePDF)
 	End Sub
 

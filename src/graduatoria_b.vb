@@ -223,7 +223,10 @@ Public Class graduatoria_b
         ' path levels. Printing the same regione twice on one day overwrites the file because of
         ' FileMode.Create.
         sfilestr = percorso & "graduatoria_regionale_b\" & CMBregione.Text & " - " & stringdate & ".pdf"
-        PdfWriter.GetInstance(doc, New System.IO.FileStream(sfilestr, System.IO.FileMode.Create))
+        ' This iTextSharp does not close the stream at document.Close, so it is closed after it;
+        ' a file left open could not be written again by a second Stampa.
+        Dim flusso As New System.IO.FileStream(sfilestr, System.IO.FileMode.Create)
+        PdfWriter.GetInstance(doc, flusso)
         doc.Open()
 
 
@@ -429,6 +432,7 @@ Public Class graduatoria_b
         Next
         ' Closing the document finishes the PDF, so the file must not be opened before this point.
         doc.Close()
+        flusso.Close()
         Process.Start(sfilestr)
     End Sub
 

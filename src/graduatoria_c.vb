@@ -608,8 +608,10 @@ Public Class graduatoria_c
 
 
         ' The writer must be attached before Open, and Close below flushes the file; Process.Start
-        ' opens it only after that.
-        PdfWriter.GetInstance(miodocumento, New FileStream(sfilestr, FileMode.Create))
+        ' opens it only after that. Closing the document does not close this stream
+        ' (iTextSharp.LGPLv2.Core), so it is closed after the document.
+        Dim flusso As New FileStream(sfilestr, FileMode.Create)
+        PdfWriter.GetInstance(miodocumento, flusso)
         miodocumento.Open()
 
         Dim miatesta As New PdfPTable(1)
@@ -817,6 +819,7 @@ Public Class graduatoria_c
         Next
 
         miodocumento.Close()
+        flusso.Close()
         Process.Start(sfilestr)
 
     End Sub

@@ -51,7 +51,10 @@ Public Class sintesi
         sfilestr = sdir & "archivio_c\Richieste modificate_" & main.TXBregione.Text & " - " & sdata & ".pdf"
         ' FileMode.Create overwrites an existing file. It throws if that file is still open in a
         ' viewer.
-        PdfWriter.GetInstance(document, New FileStream(sfilestr, FileMode.Create))
+        ' This iTextSharp does not close the stream at document.Close, so it is closed after it;
+        ' a file left open could not be written again by a second Stampa.
+        Dim flusso As New FileStream(sfilestr, FileMode.Create)
+        PdfWriter.GetInstance(document, flusso)
 
         ' Open must follow GetInstance so the writer receives the content.
         document.Open()
@@ -191,6 +194,7 @@ Public Class sintesi
         ' Close writes out the file. It must come before Process.Start, which opens the PDF in the
         ' default viewer.
         document.Close()
+        flusso.Close()
         Process.Start(sfilestr)
     End Sub
 End Class

@@ -61,7 +61,10 @@ Public Class sintesi_2
         filePDF = path & "archivio_c\" & "Richieste non importate_" & main.TXBregione.Text & " - " & data_breve & ".pdf"
         sfilestr = filePDF
         ' The writer must be attached before doc.Open so that the content goes into the file.
-        Dim stampa As iTextSharp.text.pdf.PdfWriter = iTextSharp.text.pdf.PdfWriter.GetInstance(doc, New System.IO.FileStream(filePDF, System.IO.FileMode.Create))
+        ' This iTextSharp does not close the stream at document.Close, so it is closed after it;
+        ' a file left open could not be written again by a second Stampa.
+        Dim flusso As New System.IO.FileStream(filePDF, System.IO.FileMode.Create)
+        Dim stampa As iTextSharp.text.pdf.PdfWriter = iTextSharp.text.pdf.PdfWriter.GetInstance(doc, flusso)
 
         doc.Open()
         tabella_spazio = New iTextSharp.text.pdf.PdfPTable(1)
@@ -198,6 +201,7 @@ Public Class sintesi_2
 
         'Chiudo il documento
         doc.Close()
+        flusso.Close()
         ' This runs after doc.Close, which finishes writing the file. Opening it earlier would
         ' show an incomplete PDF.
         Process.Start(filePDF)

@@ -61,7 +61,10 @@ Public Class sintesi_3
         sfilestr = cartella & "archivio_c\Richieste uguali_" & main.TXBregione.Text & " - " & str & ".pdf"
 
         ' The writer must be attached before MyDoc.Open, or nothing reaches the file.
-        PdfWriter.GetInstance(MyDoc, New FileStream(sfilestr, FileMode.Create))
+        ' This iTextSharp does not close the stream at document.Close, so it is closed after it;
+        ' a file left open could not be written again by a second Stampa.
+        Dim flusso As New FileStream(sfilestr, FileMode.Create)
+        PdfWriter.GetInstance(MyDoc, flusso)
 
         MyDoc.Open()
 
@@ -201,6 +204,7 @@ Public Class sintesi_3
 
         ' Close finishes the PDF. The file cannot be opened before this.
         MyDoc.Close()
+        flusso.Close()
         System.Diagnostics.Process.Start(sfilestr)
 
 
