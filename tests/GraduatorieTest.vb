@@ -81,7 +81,8 @@ Public Class GraduatorieTest
     End Sub
 
     ' L'intestazione del PDF di b) dice Contributo, Cofinanziamento, Importo: sotto ci vanno quelle
-    ' colonne della griglia, non l'indice di rischio.
+    ' colonne della griglia, non l'indice di rischio. La seconda stampa nella stessa finestra
+    ' riscrive lo stesso file: la prima deve averlo chiuso.
     <Theory>
     <InlineData("b", "B1|Rende|Miglioramento sismico|Scuola|100000|20000,25|120000")>
     <InlineData("c", "C2|Bianchi|Anna|Acri|B|85|80000")>
@@ -90,6 +91,8 @@ Public Class GraduatorieTest
         If Directory.Exists(cartella) Then Directory.Delete(cartella, True)
         ConGraduatoria(lettera,
             Sub(f)
+                Salva(f)
+                Voce(f, "BTTstampa2").PerformClick()
                 Salva(f)
                 Voce(f, "BTTstampa2").PerformClick()
                 Dim pdf = Directory.GetFiles(cartella).Single()

@@ -86,7 +86,10 @@ Public Class UtentiTest
         Try
             Dim pdf = Path.GetFullPath(Path.Combine(cartella, "UTENZE " & admin & " - " & Date.Today.ToString("dd-MM-yyyy") & ".pdf"))
             File.Delete(pdf)
-            Di(Utenze(ente), "BTTstampa2").PerformClick()
+            Dim stampa = Di(Utenze(ente), "BTTstampa2")
+            stampa.PerformClick()
+            ' La seconda stampa nella stessa finestra riscrive lo stesso file: la prima deve averlo chiuso.
+            stampa.PerformClick()
             Assert.True(File.Exists(pdf))
         Finally
             Chiudi()
