@@ -7,6 +7,8 @@ Public Class DB
     Public sSQL1 As String
     Public sknowpath As String
     Public codice As String
+    Private inricerca As Boolean
+    Private eliminato As Boolean
 
     Private Sub DB_Load(sender As Object, e As EventArgs) Handles Me.Load
         TLSnomeutente.Text = main.TLSnomeutente.Text
@@ -175,15 +177,21 @@ Public Class DB
         ' The narrowest filled filter wins: comune, then provincia, then regione. A comune typed
         ' with an empty provincia still searches by comune. With all three empty, the region
         ' search runs on an empty string.
-        If CMBprovincia.Text = "" And CMBcomune.Text = "" Then
-            visualizzaRegione()
-        Else
-            If CMBcomune.Text = "" Then
-                visualizzaProvincia()
+        If inricerca Then Exit Sub
+        inricerca = True
+        Try
+            If CMBprovincia.Text = "" And CMBcomune.Text = "" Then
+                visualizzaRegione()
             Else
-                visualizzaComune()
+                If CMBcomune.Text = "" Then
+                    visualizzaProvincia()
+                Else
+                    visualizzaComune()
+                End If
             End If
-        End If
+        Finally
+            inricerca = False
+        End Try
     End Sub
 
     ' ------------------------------------------BLOCCO REGIONE------------------------------
@@ -428,6 +436,7 @@ Public Class DB
         Dim Row As Integer
         ' The row comes from the current cell rather than from the event's row index. Column 3
         ' holds codrich in all three grid queries.
+        If DTGdatabaseR.CurrentCell Is Nothing Then Exit Sub
         Row = DTGdatabaseR.CurrentCell.RowIndex
         codice = DTGdatabaseR.Item(3, Row).FormattedValue
         ' This is the only place TXBrichiesta is set. Edit and delete act on the last code stored
@@ -1060,13 +1069,16 @@ Public Class DB
             MessageBoxButtons.OKCancel, MessageBoxIcon.Warning,
             MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign) = Windows.Forms.DialogResult.OK) Then
             ' The grid is re-queried after the delete so the removed row disappears. The success
-            ' message follows whenever the user confirmed; open or delete errors appear only in
-            ' the earlier message boxes.
+            ' message follows only when the delete removed at least one row; open or delete
+            ' errors appear in the earlier message boxes.
+            eliminato = False
             sceglipercorso_2()
             visualizza()
-            MessageBox.Show("I dati selezionati sono stati eliminati correttamente", "",
-            MessageBoxButtons.OK, MessageBoxIcon.Information,
-            MessageBoxDefaultButton.Button1)
+            If eliminato Then
+                MessageBox.Show("I dati selezionati sono stati eliminati correttamente", "",
+                MessageBoxButtons.OK, MessageBoxIcon.Information,
+                MessageBoxDefaultButton.Button1)
+            End If
         End If
     End Sub
 
@@ -1107,7 +1119,7 @@ Public Class DB
 
         If Conn.State = ConnectionState.Open Then
             Try
-                Cmd.ExecuteNonQuery()
+                eliminato = Cmd.ExecuteNonQuery() > 0
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
@@ -1140,7 +1152,7 @@ Public Class DB
 
         If Conn.State = ConnectionState.Open Then
             Try
-                Cmd.ExecuteNonQuery()
+                eliminato = Cmd.ExecuteNonQuery() > 0
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
