@@ -59,7 +59,7 @@ Public Class LoginForm2
 
         If usern = "" And passw = "" Then
             Exit Sub
-        ElseIf reg <> usern Or pass <> passw Then
+        ElseIf reg <> Trim(usern) Or pass <> passw Then
             MessageBox.Show("Inserire correttamente i dati")
             Exit Sub
         Else
@@ -129,7 +129,7 @@ Public Class LoginForm2
 
         If usern = "" And passw = "" Then
             Exit Sub
-        ElseIf reg <> usern Or pass <> passw Then
+        ElseIf reg <> Trim(usern) Or pass <> passw Then
             MessageBox.Show("Inserire correttamente i dati")
             Exit Sub
         Else
