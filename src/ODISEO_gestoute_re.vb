@@ -186,7 +186,7 @@ Public Class gestoute_re
         End If
         oleConnection.Close()
         '------------------
-        If p = pg Then
+        If p IsNot Nothing Then
             MessageBox.Show("Il login scelto è già in uso", "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             controllapass()
@@ -222,6 +222,7 @@ Public Class gestoute_re
         Dim us_mail As String '6
         Dim us_login As String '7
         Dim us_pass As String '8
+        If Me.DTGutenti.CurrentCell Is Nothing Then Exit Sub
         Dim rowindex As Integer = Me.DTGutenti.CurrentCell.RowIndex
         us_nome = CStr(Me.DTGutenti.Item(0, rowindex).FormattedValue)
         us_cognome = CStr(Me.DTGutenti.Item(1, rowindex).FormattedValue)
@@ -524,10 +525,10 @@ Public Class gestoute_re
                 spath = "data source=" & Application.StartupPath & "\" & nomedb & ";"
                 sknowpath = "Provider=Microsoft.Jet.OLEDB.4.0;" & spath & _
                 "Persist Security Info=True;Jet OLEDB:Database Password=password;"
-                Dim sql As String = "DELETE FROM UTENTI WHERE login = ?"
+                Dim sql As String = "DELETE FROM UTENTI WHERE CODFISC = ?"
                 Dim oleConn As OleDbConnection = New OleDbConnection(sknowpath)
                 Dim oleCommand As OleDbCommand = New OleDbCommand(sql, oleConn)
-                oleCommand.Parameters.AddWithValue("?", Me.TXBlogin.Text)
+                oleCommand.Parameters.AddWithValue("?", TXBcf_nascosto.Text)
                 Try
                     oleConn.Open()
                 Catch ex As Exception
