@@ -69,7 +69,7 @@ Partial Public Class scheda_c
         End If
 
         connessione.Close()
-        If rid_da And rid_a > 0 Then
+        If rid_da > 0 Then
             ' The building counts as classified if it was built between the classification year
             ' and the declassification year, or between the reclassification year and the request
             ' year. With classification 1981, declassification 1998, reclassification 2003 and
@@ -78,7 +78,7 @@ Partial Public Class scheda_c
                 RBTsiclass.Checked = "true"
                 RBTnoclass.Checked = "false"
                 segna_alfs()
-            ElseIf anno_da >= rid_a And anno_da <= anno_a Then
+            ElseIf rid_a > 0 And anno_da >= rid_a And anno_da <= anno_a Then
                 RBTsiclass.Checked = "true"
                 RBTnoclass.Checked = "false"
                 segna_alfs()
