@@ -173,7 +173,7 @@ Public Class gestoute_co
 
 		End If
 		myConnection.Close()
-		If utenti = login Then
+		If utenti IsNot Nothing Then
 
 			MessageBox.Show("Il login scelto è già in uso", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 			
@@ -345,10 +345,10 @@ Public Class gestoute_co
 				Dim strSql As String
 				percorso = "data source=" & Application.StartupPath & "\R8FG02.MDB;"
 				strConn = "Provider=Microsoft.Jet.OLEDB.4.0;" & percorso & "Persist Security Info=True;Jet OLEDB:Database Password=password;"
-				strSql = "DELETE FROM UTENTI WHERE login = ?"
+				strSql = "DELETE FROM UTENTI WHERE CODFISC = ?"
 				Dim myConnection As New System.Data.OleDb.OleDbConnection(strConn)
 				Dim myCommand As New System.Data.OleDb.OleDbCommand(strSql, myConnection)
-				myCommand.Parameters.AddWithValue("@login", TXBlogin.Text)
+				myCommand.Parameters.AddWithValue("@CODFISC_old", TXBcf_nascosto.Text)
 				Try
 					myConnection.Open()
 				Catch ex As Exception
