@@ -388,9 +388,9 @@ Public Class inceptor_b
             c_livello = DTGupdate.Item("livello", i).FormattedValue
             c_classif = DTGupdate.Item("classif", i).FormattedValue
             c_declassif = DTGupdate.Item("declassif", i).FormattedValue
-            ' FormattedValue is display text, so dates and numbers are parsed here with the
-            ' current culture. They are sent back as CStr text at 909 and 927 to 941.
-            c_datin = DTGupdate.Item("datin", i).FormattedValue
+            ' FormattedValue is display text, so non-empty dates and numbers are parsed here with the
+            ' current culture. They are sent back as CStr text at 909 and 927 to 941, and empty ones as null.
+            If Not cellavuota("datin", i) Then c_datin = DTGupdate.Item("datin", i).FormattedValue
             c_nomerich = DTGupdate.Item("Nome", i).FormattedValue
             c_cognomerich = DTGupdate.Item("Cognome", i).FormattedValue
             c_codfis = DTGupdate.Item("codfis", i).FormattedValue
@@ -405,10 +405,10 @@ Public Class inceptor_b
             c_coordnord = DTGupdate.Item("n", i).FormattedValue
             c_fuso = DTGupdate.Item("fuso", i).FormattedValue
             c_dich_1 = DTGupdate.Item("dich_1", i).FormattedValue
-            c_volume = DTGupdate.Item("volume", i).FormattedValue
-            c_superf = DTGupdate.Item("superficie", i).FormattedValue
+            If Not cellavuota("volume", i) Then c_volume = DTGupdate.Item("volume", i).FormattedValue
+            If Not cellavuota("superficie", i) Then c_superf = DTGupdate.Item("superficie", i).FormattedValue
             c_dich_2 = DTGupdate.Item("dich_2", i).FormattedValue
-            c_indice = DTGupdate.Item("indice", i).FormattedValue
+            If Not cellavuota("indice", i) Then c_indice = DTGupdate.Item("indice", i).FormattedValue
             c_dich_3 = DTGupdate.Item("dich_3", i).FormattedValue
             c_dich_4 = DTGupdate.Item("dich_4", i).FormattedValue
             c_dich_5 = DTGupdate.Item("dich_5", i).FormattedValue
@@ -416,10 +416,10 @@ Public Class inceptor_b
             c_dich_7 = DTGupdate.Item("dich_7", i).FormattedValue
             c_dich_8 = DTGupdate.Item("dich_8", i).FormattedValue
             c_dich_9 = DTGupdate.Item("dich_9", i).FormattedValue
-            c_qcofin = DTGupdate.Item("quotacofinan", i).FormattedValue
-            c_contrib = DTGupdate.Item("contributo", i).FormattedValue
-            c_cofin = DTGupdate.Item("cofinanziamento", i).FormattedValue
-            c_importo = DTGupdate.Item("importo", i).FormattedValue
+            If Not cellavuota("quotacofinan", i) Then c_qcofin = DTGupdate.Item("quotacofinan", i).FormattedValue
+            If Not cellavuota("contributo", i) Then c_contrib = DTGupdate.Item("contributo", i).FormattedValue
+            If Not cellavuota("cofinanziamento", i) Then c_cofin = DTGupdate.Item("cofinanziamento", i).FormattedValue
+            If Not cellavuota("importo", i) Then c_importo = DTGupdate.Item("importo", i).FormattedValue
             c_allegati = DTGupdate.Item("allegati", i).FormattedValue
             c_responsabile = DTGupdate.Item("responsabile", i).FormattedValue
 
@@ -432,7 +432,7 @@ Public Class inceptor_b
             cmmnew.Parameters.AddWithValue("@regin", Trim(c_regione))
             cmmnew.Parameters.AddWithValue("@provin", Trim(c_provincia))
             cmmnew.Parameters.AddWithValue("@comin", Trim(c_comune))
-            cmmnew.Parameters.AddWithValue("@datin", CStr(c_datin))
+            cmmnew.Parameters.AddWithValue("@datin", If(cellavuota("datin", i), CObj(DBNull.Value), CStr(c_datin)))
             cmmnew.Parameters.AddWithValue("@livello", c_livello)
             cmmnew.Parameters.AddWithValue("@classif", c_classif)
             cmmnew.Parameters.AddWithValue("@declassif", c_declassif)
@@ -450,10 +450,10 @@ Public Class inceptor_b
             cmmnew.Parameters.AddWithValue("@n", c_coordnord)
             cmmnew.Parameters.AddWithValue("@fuso", c_fuso)
             cmmnew.Parameters.AddWithValue("@dich_1", c_dich_1)
-            cmmnew.Parameters.AddWithValue("@volume", CStr(c_volume))
-            cmmnew.Parameters.AddWithValue("@superficie", CStr(c_superf))
+            cmmnew.Parameters.AddWithValue("@volume", If(cellavuota("volume", i), CObj(DBNull.Value), CStr(c_volume)))
+            cmmnew.Parameters.AddWithValue("@superficie", If(cellavuota("superficie", i), CObj(DBNull.Value), CStr(c_superf)))
             cmmnew.Parameters.AddWithValue("@dich_2", c_dich_2)
-            cmmnew.Parameters.AddWithValue("@indice", CStr(c_indice))
+            cmmnew.Parameters.AddWithValue("@indice", If(cellavuota("indice", i), CObj(DBNull.Value), CStr(c_indice)))
             cmmnew.Parameters.AddWithValue("@dich_3", c_dich_3)
             cmmnew.Parameters.AddWithValue("@dich_4", c_dich_4)
             cmmnew.Parameters.AddWithValue("@dich_5", c_dich_5)
@@ -461,10 +461,10 @@ Public Class inceptor_b
             cmmnew.Parameters.AddWithValue("@dich_7", c_dich_7)
             cmmnew.Parameters.AddWithValue("@dich_8", c_dich_8)
             cmmnew.Parameters.AddWithValue("@dich_9", c_dich_9)
-            cmmnew.Parameters.AddWithValue("@quotacofinan", CStr(c_qcofin))
-            cmmnew.Parameters.AddWithValue("@contributo", CStr(c_contrib))
-            cmmnew.Parameters.AddWithValue("@cofinanziamento", CStr(c_cofin))
-            cmmnew.Parameters.AddWithValue("@importo", CStr(c_importo))
+            cmmnew.Parameters.AddWithValue("@quotacofinan", If(cellavuota("quotacofinan", i), CObj(DBNull.Value), CStr(c_qcofin)))
+            cmmnew.Parameters.AddWithValue("@contributo", If(cellavuota("contributo", i), CObj(DBNull.Value), CStr(c_contrib)))
+            cmmnew.Parameters.AddWithValue("@cofinanziamento", If(cellavuota("cofinanziamento", i), CObj(DBNull.Value), CStr(c_cofin)))
+            cmmnew.Parameters.AddWithValue("@importo", If(cellavuota("importo", i), CObj(DBNull.Value), CStr(c_importo)))
             cmmnew.Parameters.AddWithValue("@allegati", c_allegati)
             cmmnew.Parameters.AddWithValue("@responsabile", Trim(c_responsabile))
 
@@ -489,6 +489,9 @@ Public Class inceptor_b
         Next
 
     End Sub
+    Private Function cellavuota(ByVal colonna As String, ByVal riga As Integer) As Boolean
+        Return CStr(DTGupdate.Item(colonna, riga).FormattedValue) = ""
+    End Function
     Private Sub conteggiofinale()
         ' Matching codes have been replaced by this point, so the count of equal codes is shown as
         ' 0.
