@@ -835,7 +835,7 @@ Partial Class main
         '
         'SFDsalva
         '
-        Me.SFDsalva.DefaultExt = "mdb files (*.mdb)|*.mdb"
+        Me.SFDsalva.DefaultExt = "mdb"
         Me.SFDsalva.Filter = "mdb files (*.mdb)|*.mdb"
         Me.SFDsalva.Title = "Nome del file da salvare"
         '
