@@ -84,10 +84,9 @@ Public Class main
             TXBregione.Text = " "
             TSBLogout.Enabled = "False"
             TSMLogoutR.Enabled = "False"
+            ' This runs only when the logout dialog returned OK.
+            TLSnomeutente.Text = "non attivo"
         End If
-        ' This runs even when the logout dialog is cancelled, so the label shows "non attivo"
-        ' while the commands stay enabled.
-        TLSnomeutente.Text = "non attivo"
     End Sub
     ''' <summary>
     ''' The title is set after Show, so LoginForm1 runs its Load with its designer title and
@@ -322,9 +321,9 @@ Public Class main
             TXBcomune.Text = ""
             TSBLogout.Enabled = "False"
             TSMLogoutC.Enabled = "False"
+            ' This runs only when the dialog returned OK.
+            TLSnomeutente.Text = "non attivo"
         End If
-        ' This runs whether or not the dialog returned OK.
-        TLSnomeutente.Text = "non attivo"
 
     End Sub
 
@@ -498,7 +497,7 @@ Public Class main
         data = Trim(Replace(data, ":", ""))
         data = Trim(Replace(data, " ", "_"))
         '---------percorso predefinito quello del pc-----------'
-        SFDsalva.InitialDirectory = (System.IO.Path.GetFullPath(DesktopLocation.ToString))
+        SFDsalva.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         ' Only the suggested name is set here. The user can still change the name and folder in
         ' the dialog.
         SFDsalva.FileName = "archivio_b_" & data & ".mdb"
@@ -743,7 +742,7 @@ Public Class main
         data = Trim(Replace(data, ":", ""))
         data = Trim(Replace(data, " ", "_"))
         '---------percorso predefinito quello del pc-----------'
-        SFDsalva.InitialDirectory = (System.IO.Path.GetFullPath(DesktopLocation.ToString))
+        SFDsalva.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         SFDsalva.FileName = "archivio_c_" & data & ".mdb"
         If SFDsalva.ShowDialog() = Windows.Forms.DialogResult.OK Then
             copia_file_c()
