@@ -307,6 +307,7 @@ Partial Public Class scheda_b
             If TXBcodice.Text = "" Then
                 codrichiesta()
                 compila()
+                If TXBcodice.Text = "" Then Exit Sub
                 Call invia_stampa()
             Else
                 modifica()
@@ -397,6 +398,7 @@ Partial Public Class scheda_b
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            TXBcodice.Text = ""
         End Try
 
         If cn.State = ConnectionState.Open Then
@@ -404,6 +406,7 @@ Partial Public Class scheda_b
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
+                TXBcodice.Text = ""
             End Try
         End If
         cn.Close()
