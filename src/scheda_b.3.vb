@@ -160,6 +160,7 @@ Partial Public Class scheda_b
                 MessageBox.Show(ex.Message)
             End Try
         End If
+        ocn.Close()
     End Sub
 
     Private Sub RBTraff_CheckedChanged(sender As Object, e As EventArgs) Handles RBTraff.CheckedChanged
