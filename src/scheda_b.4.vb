@@ -237,12 +237,11 @@ Partial Public Class scheda_b
         tabellaprinc11 = New iTextSharp.text.pdf.PdfPTable(21)
         tabellaprinc11.WidthPercentage = 100
 
-        ' Assigning a Boolean to a String stores the text "True" or "False". If none of the three
-        ' buttons is checked, the If below changes nothing and the boxes print that text instead
-        ' of a blank or an X.
-        Vert = RBTraff.Checked
-        Diag = RBTdemo.Checked
-        Orizz = RBTmigl.Checked
+        ' All three boxes start blank. If none of the three buttons is checked, the If below
+        ' changes nothing and the boxes print blank.
+        Vert = " "
+        Diag = " "
+        Orizz = " "
         ' Comparing Checked with a string converts the string to Boolean, so "true" and "True"
         ' test the same thing. The buttons are tested in this order, and only the first checked
         ' one gets the X.
@@ -477,7 +476,7 @@ Partial Public Class scheda_b
         cella.Colspan = 9
         cella.Rowspan = 1
         cella.HorizontalAlignment = Element.ALIGN_LEFT
-        cella.VerticalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabella0.AddCell(cella)
         cella = New PdfPCell(New Phrase(TXBcontributo.Text + " €", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(0, 0, 0)
@@ -485,7 +484,7 @@ Partial Public Class scheda_b
         cella.Colspan = 3
         cella.Rowspan = 1
         cella.HorizontalAlignment = Element.ALIGN_RIGHT
-        cella.VerticalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabella0.AddCell(cella)
         cella = New PdfPCell(New Phrase("l'importo del cofinanziamento è pari a: ", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(0, 0, 0)
@@ -493,7 +492,7 @@ Partial Public Class scheda_b
         cella.Colspan = 9
         cella.Rowspan = 1
         cella.HorizontalAlignment = Element.ALIGN_LEFT
-        cella.VerticalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabella0.AddCell(cella)
         cella = New PdfPCell(New Phrase(TXBcofinanz.Text + " €", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(0, 0, 0)
@@ -501,7 +500,7 @@ Partial Public Class scheda_b
         cella.Colspan = 3
         cella.Rowspan = 1
         cella.HorizontalAlignment = Element.ALIGN_RIGHT
-        cella.VerticalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabella0.AddCell(cella)
         cella = New PdfPCell(New Phrase("L'IMPORTO TOTALE DELL'INTERVENTO È PARI A: ", FontFactory.GetFont("Helvetica-Bold")))
         cella.BorderColor = New BaseColor(0, 0, 0)
@@ -509,7 +508,7 @@ Partial Public Class scheda_b
         cella.Colspan = 9
         cella.Rowspan = 1
         cella.HorizontalAlignment = Element.ALIGN_LEFT
-        cella.VerticalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabella0.AddCell(cella)
         ' The total is printed from its own box exactly as typed. Nothing here derives it from, or
         ' checks it against, the contribution and co-financing above.
@@ -519,7 +518,7 @@ Partial Public Class scheda_b
         cella.Colspan = 3
         cella.Rowspan = 1
         cella.HorizontalAlignment = Element.ALIGN_RIGHT
-        cella.VerticalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabella0.AddCell(cella)
 
         document.Add(tabella0)
