@@ -304,7 +304,7 @@ Partial Public Class scheda_b
         ' A period is stored as a comma, so all decimals use one separator.
         If e.KeyChar = "." Then c = 44
         If TXBindice.TextLength = 0 And c = 46 Then c = 0
-        If c = 44 And TXBindice.Text.IndexOf(",") > 0 Then c = 0
+        If c = 44 And TXBindice.Text.IndexOf(",") >= 0 Then c = 0
         ' A null character inserts nothing, so a rejected key is discarded.
         e.KeyChar = Chr(c)
     End Sub
@@ -314,7 +314,7 @@ Partial Public Class scheda_b
         If c > Keys.D9 Then c = 0
         If e.KeyChar = "." Then c = 44
         If TXBvolume.TextLength = 0 And c = 46 Then c = 0
-        If c = 44 And TXBvolume.Text.IndexOf(",") > 0 Then c = 0
+        If c = 44 And TXBvolume.Text.IndexOf(",") >= 0 Then c = 0
         e.KeyChar = Chr(c)
     End Sub
     Private Sub TXBsuperficie_Keypress(sender As Object, e As KeyPressEventArgs) Handles TXBsuperficie.KeyPress
@@ -323,7 +323,7 @@ Partial Public Class scheda_b
         If c > Keys.D9 Then c = 0
         If e.KeyChar = "." Then c = 44
         If TXBsuperficie.TextLength = 0 And c = 46 Then c = 0
-        If c = 44 And TXBsuperficie.Text.IndexOf(",") > 0 Then c = 0
+        If c = 44 And TXBsuperficie.Text.IndexOf(",") >= 0 Then c = 0
         e.KeyChar = Chr(c)
     End Sub
     Private Sub TXBpercofinan_Keypress(sender As Object, e As KeyPressEventArgs) Handles TXBpercofinan.KeyPress
@@ -331,7 +331,7 @@ Partial Public Class scheda_b
         If c < Keys.D0 And c <> 24 And c <> Keys.Back And e.KeyChar <> "." And e.KeyChar <> "," Then c = 0
         If c > Keys.D9 Then c = 0
         If e.KeyChar = "." Then c = 44
-        If c = 44 And TXBpercofinan.Text.IndexOf(",") > 0 Then c = 0
+        If c = 44 And TXBpercofinan.Text.IndexOf(",") >= 0 Then c = 0
         e.KeyChar = Chr(c)
     End Sub
 
