@@ -1719,7 +1719,7 @@ Partial Class scheda_b
         Me.TXBqualità.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.TXBqualità.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TXBqualità.Location = New System.Drawing.Point(105, 99)
-        Me.TXBqualità.MaxLength = 16
+        Me.TXBqualità.MaxLength = 32767
         Me.TXBqualità.Name = "TXBqualità"
         Me.TXBqualità.Size = New System.Drawing.Size(327, 25)
         Me.TXBqualità.TabIndex = 4
