@@ -599,10 +599,11 @@ Partial Public Class scheda_c
 
         If TXBannoreal.Text <> "0" Then
             GRBsism.Enabled = False
-            ' The text is converted implicitly, so text that is not a whole number throws here.
+            ' Text that is not a whole number leaves the method here.
             ' Text such as "00" gets past the "0" test above and converts to 0, which matches no
             ' range below: no period is selected, yet CKBclassificazione is still checked.
-            Dim annoNum As Integer = (TXBannoreal.Text)
+            Dim annoNum As Integer
+            If Not Integer.TryParse(TXBannoreal.Text, annoNum) Then Exit Sub
             cercaclass()
             ' The ranges are: up to 1919 gives epoca 1, 1920-1945 gives 2, 1946-1961 gives 3,
             ' 1962-1971 gives 4, 1972-1981 gives 5, 1982-1984 gives 6, and after 1984 gives 7. A
