@@ -327,17 +327,20 @@ Partial Public Class scheda_c
                 MessageBox.Show(ex.Message)
             End Try
         End If
+        adattatorectc.Close()
     End Sub
 
 
 
     ''' <summary>
-    ''' Prints, then opens sfilestr with its associated program. The Process.Start runs whether or
-    ''' not invia_stampa got past the consent check.
+    ''' Prints, then opens sfilestr with its associated program. The Process.Start runs only when
+    ''' consent was given.
     ''' </summary>
     Private Sub BTTstampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTTstampa.Click
         Call invia_stampa()
-        Process.Start(sfilestr)
+        If RBTnondo.Checked = False And RBTdo.Checked = True Then
+            Process.Start(sfilestr)
+        End If
         ' Disabled after the first click, whatever the outcome, so each form instance prints at
         ' most once.
         BTTstampa.Enabled = False
