@@ -614,6 +614,10 @@ Partial Public Class scheda_c
                     x = "X"
                     w = " "
                     bx = " "
+                Else
+                    w = " "
+                    bx = " "
+                    x = " "
                 End If
 
             End If
@@ -759,6 +763,9 @@ Partial Public Class scheda_c
             If RBTcatter.Checked = "true" Then
                 ff = "X"
                 zf = " "
+            Else
+                zf = " "
+                ff = " "
             End If
 
         End If
@@ -1117,6 +1124,8 @@ Partial Public Class scheda_c
 
                                 If RBT1984.Checked = "true" Then
                                     tp = "dopo il 1984"
+                                Else
+                                    tp = " "
                                 End If
 
                             End If
@@ -1144,6 +1153,8 @@ Partial Public Class scheda_c
 
                 If RBTacc.Checked = "true" Then
                     tip = "acciaio"
+                Else
+                    tip = " "
                 End If
 
             End If
@@ -1347,6 +1358,9 @@ Partial Public Class scheda_c
             If RBTnoclass.Checked = "true" Then
                 nz = "X"
                 vc = " "
+            Else
+                vc = " "
+                nz = " "
             End If
 
         End If
@@ -1396,6 +1410,9 @@ Partial Public Class scheda_c
             If RBTnopiano.Checked = "true" Then
                 tf = "X"
                 tg = " "
+            Else
+                tg = " "
+                tf = " "
             End If
 
         End If
@@ -1459,6 +1476,9 @@ Partial Public Class scheda_c
             If RBTnosgomb.Checked = "true" Then
                 yp = "X"
                 nq = " "
+            Else
+                nq = " "
+                yp = " "
             End If
 
         End If
@@ -1529,7 +1549,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab14.AddCell(cell)
 
         cell = New PdfPCell(New Phrase("Miglioramento sismico", FontFactory.GetFont("Helvetica")))
@@ -1538,7 +1558,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab14.AddCell(cell)
 
         cell = New PdfPCell(New Phrase("Demolizione e ricostruzione", FontFactory.GetFont("Helvetica")))
@@ -1547,7 +1567,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab14.AddCell(cell)
 
         cell = New PdfPCell(New Phrase(TXBcontraff.Text + " euro", FontFactory.GetFont("Helvetica")))
@@ -1556,7 +1576,7 @@ Partial Public Class scheda_c
         cell.PaddingBottom = 5
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab14.AddCell(cell)
 
         cell = New PdfPCell(New Phrase(TXBcontmigl.Text + " euro", FontFactory.GetFont("Helvetica")))
@@ -1565,7 +1585,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab14.AddCell(cell)
 
         cell = New PdfPCell(New Phrase(TXBcontdem.Text + " euro", FontFactory.GetFont("Helvetica")))
@@ -1574,7 +1594,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab14.AddCell(cell)
 
         myDoc.Add(tab14)
@@ -1593,7 +1613,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab15.AddCell(cell)
 
         cell = New PdfPCell(New Phrase("Miglioramento sismico", FontFactory.GetFont("Helvetica")))
@@ -1602,7 +1622,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab15.AddCell(cell)
 
         cell = New PdfPCell(New Phrase("Demolizione e ricostruzione", FontFactory.GetFont("Helvetica")))
@@ -1611,7 +1631,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab15.AddCell(cell)
 
         cell = New PdfPCell(New Phrase(TXBpuntraff.Text, FontFactory.GetFont("Helvetica")))
@@ -1620,7 +1640,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab15.AddCell(cell)
 
         cell = New PdfPCell(New Phrase(TXBpuntmigl.Text, FontFactory.GetFont("Helvetica")))
@@ -1629,7 +1649,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab15.AddCell(cell)
 
         cell = New PdfPCell(New Phrase(TXBpuntdem.Text, FontFactory.GetFont("Helvetica")))
@@ -1638,7 +1658,7 @@ Partial Public Class scheda_c
         cell.Colspan = 4
         cell.Rowspan = 1
         cell.HorizontalAlignment = Element.ALIGN_CENTER
-        cell.VerticalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tab15.AddCell(cell)
 
         myDoc.Add(tab15)
