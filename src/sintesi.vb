@@ -45,7 +45,7 @@ Public Class sintesi
         ' cannot appear in a file name, so dd/MM/yyyy becomes dd-MM-yyyy.
         sdata = Trim(Replace(data, "/", "-"))
         sdir = Application.StartupPath & "\"
-        scodric = DTGsintesi.Item(2, riga).Value 'variabile di salvataggio codice richiesta da salvare
+        If riga < DTGsintesi.Rows.Count Then scodric = DTGsintesi.Item(2, riga).Value 'variabile di salvataggio codice richiesta da salvare
         ' The name depends only on region and date. A second print on the same day for the same
         ' region replaces the earlier report.
         sfilestr = sdir & "archivio_c\Richieste modificate_" & main.TXBregione.Text & " - " & sdata & ".pdf"
