@@ -19,8 +19,6 @@ Public Class sintesi_3
 
     Private Sub BTTstampa_Click(sender As Object, e As EventArgs) Handles BTTstampa.Click
         invia_stampa()
-        ' sfilestr is only assigned inside stampaPDF, so this has to run after invia_stampa.
-        System.Diagnostics.Process.Start(sfilestr)
     End Sub
 
     Private Sub invia_stampa()
