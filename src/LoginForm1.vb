@@ -54,7 +54,7 @@ Public Class LoginForm1
             Exit Sub
         End If
 
-        If nickutente = nomeutente And passwdnick = passwd Then
+        If nickutente = Trim(nomeutente) And passwdnick = passwd Then
             Dim form As gestoute_re = New gestoute_re
             Dim formcom As gestoute_co = New gestoute_co
             Dim strdbcom As String
