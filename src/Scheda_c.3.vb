@@ -439,6 +439,7 @@ Partial Public Class scheda_c
                 If TXBcodice.Text = "" Then
                     codrichiesta()
                     compila()
+                    If TXBcodice.Text = "" Then Exit Sub
                     invia_stampa()
                 Else
                     modifica()

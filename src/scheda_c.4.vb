@@ -168,12 +168,14 @@ Partial Public Class scheda_c
             cn.Open()
         Catch myerror As Exception
             MessageBox.Show(myerror.Message)
+            TXBcodice.Text = ""
         End Try
         If cn.State = ConnectionState.Open Then
             Try
                 cmd.ExecuteNonQuery()
             Catch MyError As Exception
                 MessageBox.Show(MyError.Message)
+                TXBcodice.Text = ""
             End Try
         End If
         cn.Close()
