@@ -190,7 +190,6 @@ Public Class graduatoria_b
     Private Sub BTTstampa2_Click(sender As Object, e As EventArgs) Handles BTTstampa2.Click
         invia_stampa()
 
-        Process.Start(sfilestr)
         ' Printing stays off until the next save turns it back on.
         BTTstampa2.Enabled = False
     End Sub

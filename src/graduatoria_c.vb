@@ -554,7 +554,6 @@ Public Class graduatoria_c
 
     Private Sub BTTstampa2_Click(sender As System.Object, e As System.EventArgs) Handles BTTstampa2.Click
         invia_stampa()
-        Process.Start(sfilestr)
         ' After one print the button stays disabled until Salva enables it again.
         BTTstampa2.Enabled = False
     End Sub

@@ -14,7 +14,6 @@ Public Class sintesi
 
     Private Sub BTTstampa_Click(sender As Object, e As EventArgs) Handles BTTstampa.Click
         invia_stampa()
-        Process.Start(sfilestr)
     End Sub
 
     Private Sub invia_stampa()

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Window listing the requests that were not imported. sfilestr is the path BTTstampa opens after
-''' the report is built; stampaPDF sets it to the PDF it writes.
+''' Window listing the requests that were not imported. stampaPDF sets sfilestr to the PDF it
+''' writes and opens.
 ''' </summary>
 Public Class sintesi_2
     Public sfilestr As String
@@ -10,7 +10,6 @@ Public Class sintesi_2
 
     Private Sub BTTstampa_Click(sender As Object, e As EventArgs) Handles BTTstampa.Click
         invia_stampa()
-        Process.Start(sfilestr)
     End Sub
     ''' <summary>
     ''' Makes sure archivio_c exists under the program folder before the report is written.
