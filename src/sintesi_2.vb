@@ -54,7 +54,7 @@ Public Class sintesi_2
         Dim comune As String
         Dim riga As Integer
         Dim valore As String
-        valore = DTGsintesi.Item(2, riga).Value
+        If riga < DTGsintesi.Rows.Count Then valore = DTGsintesi.Item(2, riga).Value
         ' FileMode.Create overwrites the file, so a second print for the same region on the same
         ' day replaces the earlier one.
         filePDF = path & "archivio_c\" & "Richieste non importate_" & main.TXBregione.Text & " - " & data_breve & ".pdf"

@@ -7,8 +7,7 @@ Imports iTextSharp.text.html
 
 
 ''' <summary>
-''' Lists duplicate requests. sfilestr holds the path of the last PDF written. icnt must be a valid
-''' row index of DTGsintesi before printing.
+''' Lists duplicate requests. sfilestr holds the path of the last PDF written.
 ''' </summary>
 Public Class sintesi_3
     Public icnt As Integer
@@ -51,8 +50,7 @@ Public Class sintesi_3
 
         Dim cella As PdfPCell
 
-        ' Throws if icnt is outside the grid's rows.
-        stm = DTGsintesi.Item(2, icnt).Value
+        If icnt < DTGsintesi.Rows.Count Then stm = DTGsintesi.Item(2, icnt).Value
 
         ' The name depends only on region and day, so reprinting on the same day overwrites the
         ' earlier report (FileMode.Create).
