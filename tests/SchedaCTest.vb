@@ -328,6 +328,16 @@ Public Class SchedaCTest
         Assert.Equal(If(classificato, 0, 0.2F), s.alfs)
     End Sub
 
+    <Fact>
+    Public Sub UnAnnoNonNumericoNonScegliePeriodo()
+        Entra().TSMApri_c.PerformClick()
+        Dim s = Ultima(Of scheda_c)()
+
+        s.TXBannoreal.Text = "19x"
+
+        Assert.False(s.GRBepoca.Controls.OfType(Of RadioButton)().Any(Function(r) r.Checked))
+    End Sub
+
     ' Contributi (rafforzamento, miglioramento, demolizione): il minore tra superficie per 100, 150,
     ' 200 e la somma dei tetti delle unità (20000, 30000, 40000 l'abitativa, la metà le altre).
     ' Punteggi: eta(epoca, tipologia) x Fact x (1 + alfs + alfv + alfo), Fact = ag x 200000 x

@@ -69,6 +69,8 @@ Public Class UtentiTest
             Di(g, "BTTmodifica2").PerformClick()
             Assert.Equal("ingegnere", Righe(FileDi(ente), "SELECT Qualifica FROM UTENTI WHERE Login = 'lverdi'").Rows(0)(0))
 
+            ' Si elimina l'utente scelto nella griglia, anche se il login nel modulo è cambiato.
+            Di(g, "TXBlogin").Text = "lverdi2"
             Rispondi("lverdi", "segret")
             Di(g, "BTTelimina2").PerformClick()
             Assert.Equal(1, Righe(FileDi(ente), "SELECT * FROM UTENTI").Rows.Count)
@@ -101,6 +103,8 @@ Public Class UtentiTest
     <InlineData("C", "TXBprovi", "", "Inserire i dati mancanti")>
     <InlineData("R", "TXBlogin", "mrossi", "Il login scelto è già in uso")>
     <InlineData("C", "TXBlogin", "abianchi", "Il login scelto è già in uso")>
+    <InlineData("R", "TXBlogin", "MRossi", "Il login scelto è già in uso")>
+    <InlineData("C", "TXBlogin", "ABianchi", "Il login scelto è già in uso")>
     <InlineData("R", "TXBpass1", "corta", "La password deve essere superiore a 6 caratteri")>
     <InlineData("C", "TXBpass1", "corta", "La password deve essere superiore a 6 caratteri")>
     <InlineData("R", "TXBpass2", "segreta", "Ripeti correttamente la password scelta")>
