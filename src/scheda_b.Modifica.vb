@@ -11,7 +11,7 @@ Partial Public Class scheda_b
         ' Writes every field of the form into the DATI1 row whose codrich equals TXBcodice. Open
         ' and execute errors are shown in a message box and not rethrown.
         Dim codice As String = TXBcodice.Text
-        Dim squadra, area As Single
+        Dim volume, area As Single
         Dim regione As String
         regione = CMBregione.Text
         Dim provincia As String
@@ -41,7 +41,7 @@ Partial Public Class scheda_b
         frazione = TXBfrazione.Text
         viapiazza = TXBviapiazza.Text
         civico = TXBcivico.Text
-        Dim orientamento As String
+        Dim dich1 As String
 
         Dim est, nord, fuso As String
         est = TXBe.Text
@@ -49,27 +49,27 @@ Partial Public Class scheda_b
         fuso = TXBfuso.Text
         ' A CheckState assigned to a String becomes its number: "0" unchecked, "1" checked, "2"
         ' indeterminate. The dich_n and allegati columns receive these digits.
-        orientamento = CKBdich_1.CheckState
+        dich1 = CKBdich_1.CheckState
         ' The text boxes convert implicitly to numbers here and below. An empty or non-numeric box
         ' throws before the connection is opened.
-        squadra = TXBvolume.Text
+        volume = TXBvolume.Text
         area = TXBsuperficie.Text
 
         Dim dich2 As String
         dich2 = CKBdich_2.CheckState
         Dim indice As Double
-        Dim rappresentazione As String
-        Dim talea As String
-        Dim incrocio, androm As String
-        Dim acondraplasia, piante_prec, docstatus As String
+        Dim dich3 As String
+        Dim dich4 As String
+        Dim dich5, dich6 As String
+        Dim dich7, dich8, dich9 As String
         indice = TXBindice.Text
-        rappresentazione = CKBdich_3.CheckState
-        talea = CKBdich_4.CheckState
-        incrocio = CKBdich_5.CheckState
-        androm = CKBdich_6.CheckState
-        acondraplasia = CKBdich_7.CheckState
-        piante_prec = CKBdich_8.CheckState
-        docstatus = CKBdich_9.CheckState
+        dich3 = CKBdich_3.CheckState
+        dich4 = CKBdich_4.CheckState
+        dich5 = CKBdich_5.CheckState
+        dich6 = CKBdich_6.CheckState
+        dich7 = CKBdich_7.CheckState
+        dich8 = CKBdich_8.CheckState
+        dich9 = CKBdich_9.CheckState
 
         Dim quotacofin As Single
         Dim contrib As Single
@@ -84,21 +84,21 @@ Partial Public Class scheda_b
         Dim responsabile_modifica As String
         responsabile_modifica = TLSnomeutente.Text
 
-        Dim unparticolo_str As String
-        Dim secondoparticolo_str As String
-        Dim devastring As String
+        Dim connessione As String
+        Dim aggiornamento As String
+        Dim percorso As String
 
         ' The database file is looked for in the executable's folder.
-        devastring = "data source=" + Application.StartupPath + "\R8FG70.MDB;"
-        unparticolo_str = "Provider=Microsoft.Jet.OLEDB.4.0;" & devastring & "Persist Security Info=True;" & "Jet OLEDB:Database Password=password;"
-        secondoparticolo_str = "UPDATE DATI1 SET codrich = ?, regin = ?, provin = ?, comin = ?, datin = ?, livello = ?, classif = ?, " & _
+        percorso = "data source=" + Application.StartupPath + "\R8FG70.MDB;"
+        connessione = "Provider=Microsoft.Jet.OLEDB.4.0;" & percorso & "Persist Security Info=True;" & "Jet OLEDB:Database Password=password;"
+        aggiornamento = "UPDATE DATI1 SET codrich = ?, regin = ?, provin = ?, comin = ?, datin = ?, livello = ?, classif = ?, " & _
                                "declassif = ?, Nome = ?, Cognome = ?, codfis = ?, qualità = ?, intervento = ?, denominato = ?, destinazione = ?, " & _
                                "frazione = ?, viapiazza = ?, civico = ?, e = ?, n = ?, fuso = ?, dich_1 = ?, volume = ?, superficie = ?, dich_2 = ?, " & _
                                "indice = ?, dich_3 = ?, dich_4 = ?, dich_5 = ?, dich_6 = ?, dich_7 = ?, dich_8 = ?, dich_9 = ?, quotacofinan = ?, contributo = ?, cofinanziamento = ?, importo = ?, allegati = ?, " & _
                                "responsabilemodifica = ? WHERE codrich = ?"
 
-        Dim ocn As OleDbConnection = New OleDbConnection(unparticolo_str)
-        Dim ocm As OleDbCommand = New OleDbCommand(secondoparticolo_str, ocn)
+        Dim ocn As OleDbConnection = New OleDbConnection(connessione)
+        Dim ocm As OleDbCommand = New OleDbCommand(aggiornamento, ocn)
         ' OLE DB ignores the "?" names and binds parameters by position. Each AddWithValue must
         ' stay in the same order as the placeholders in the UPDATE, 40 in all.
         ocm.Parameters.AddWithValue("?", codice)
@@ -124,18 +124,18 @@ Partial Public Class scheda_b
         ocm.Parameters.AddWithValue("?", est)
         ocm.Parameters.AddWithValue("?", nord)
         ocm.Parameters.AddWithValue("?", fuso)
-        ocm.Parameters.AddWithValue("?", orientamento)
-        ocm.Parameters.AddWithValue("?", CStr(squadra))
+        ocm.Parameters.AddWithValue("?", dich1)
+        ocm.Parameters.AddWithValue("?", CStr(volume))
         ocm.Parameters.AddWithValue("?", CStr(area))
         ocm.Parameters.AddWithValue("?", dich2)
         ocm.Parameters.AddWithValue("?", CStr(indice))
-        ocm.Parameters.AddWithValue("?", rappresentazione)
-        ocm.Parameters.AddWithValue("?", talea)
-        ocm.Parameters.AddWithValue("?", incrocio)
-        ocm.Parameters.AddWithValue("?", androm)
-        ocm.Parameters.AddWithValue("?", acondraplasia)
-        ocm.Parameters.AddWithValue("?", piante_prec)
-        ocm.Parameters.AddWithValue("?", docstatus)
+        ocm.Parameters.AddWithValue("?", dich3)
+        ocm.Parameters.AddWithValue("?", dich4)
+        ocm.Parameters.AddWithValue("?", dich5)
+        ocm.Parameters.AddWithValue("?", dich6)
+        ocm.Parameters.AddWithValue("?", dich7)
+        ocm.Parameters.AddWithValue("?", dich8)
+        ocm.Parameters.AddWithValue("?", dich9)
         ocm.Parameters.AddWithValue("?", CStr(quotacofin))
         ocm.Parameters.AddWithValue("?", CStr(contrib))
         ocm.Parameters.AddWithValue("?", CStr(cofin))
@@ -184,15 +184,15 @@ Partial Public Class scheda_b
     Private Sub invia_stampa()
         Dim pagina As Document
         pagina = New Document
-        Dim asd As String = Application.StartupPath + "\"
+        Dim percorso As String = Application.StartupPath + "\"
 
         ' The archive folder under the startup path is created if missing, so STAMPAPDF always
         ' finds it in place.
-        If Directory.Exists(asd + "archivio_b") Then
+        If Directory.Exists(percorso + "archivio_b") Then
             STAMPAPDF()
         Else
             ' Try to create the directory.
-            Directory.CreateDirectory(asd + "archivio_b")
+            Directory.CreateDirectory(percorso + "archivio_b")
             STAMPAPDF()
         End If
     End Sub
