@@ -145,10 +145,10 @@ Public Class LoginForm2
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTok.Click
-        Dim test2 As String
-        test2 = Me.Text
+        Dim titolo As String
+        titolo = Me.Text
 
-        Select Case test2
+        Select Case titolo
             Case "Utente Regione"
                 ok_regione()
 

@@ -59,8 +59,6 @@ Public Class gestoute_re
                 Me.DTGutenti.Columns(8).Visible = False
                 Me.DTGutenti.ClearSelection() 'rimuove il colore blu della prima riga del datagrid
 
-                Dim dr As DataRowCollection = Dt.Rows
-
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try

@@ -54,7 +54,6 @@ Public Class gestoute_co
 				DTGutenti.Columns(5).Visible = False
 				DTGutenti.Columns(10).Visible = False
 				DTGutenti.ClearSelection()
-				Dim myRecords As DataRowCollection = dt.Rows()
 
 			Catch ex As Exception
 				MessageBox.Show(ex.Message)

@@ -683,7 +683,6 @@ Public Class graduatoria_b
                 DTGrichieste.Columns(7).SortMode = DataGridViewColumnSortMode.NotSortable
                 DTGrichieste.Columns(8).SortMode = DataGridViewColumnSortMode.NotSortable
                 DTGrichieste.Columns(9).SortMode = DataGridViewColumnSortMode.NotSortable
-                Dim rowsCollection As DataRowCollection = myDT.Rows
 
 
                 Dim i As Integer
@@ -757,8 +756,6 @@ Public Class graduatoria_b
                 DTGrichieste.Columns(8).HeaderText = "Cofinanziamento"
                 DTGrichieste.Columns(9).HeaderText = "Importo"
 
-                Dim rowsCollection As DataRowCollection = myDT.Rows
-
 
                 Dim i As Integer
                 Dim codint As String
@@ -827,8 +824,6 @@ Public Class graduatoria_b
                 DTGrichieste.Columns(7).HeaderText = "Contributo"
                 DTGrichieste.Columns(8).HeaderText = "Cofinanziamento"
                 DTGrichieste.Columns(9).HeaderText = "Importo"
-
-                Dim rowsCollection As DataRowCollection = myDT.Rows
 
 
                 Dim i As Integer

@@ -244,8 +244,8 @@ Public Class graduatoria_c
                 totali.Fill(insiemedati, "regin")
                 ' Calling Close again below has no effect once the connection is already closed.
                 connessione.Close()
-                Dim prova As DataTable = insiemedati.Tables("regin")
-                vista = prova.DefaultView
+                Dim tabella As DataTable = insiemedati.Tables("regin")
+                vista = tabella.DefaultView
                 ' DataMember must equal the table name used in Fill, or the grid binds to nothing.
                 DTGrichieste.DataSource = insiemedati
                 DTGrichieste.DataMember = "regin"
@@ -272,8 +272,6 @@ Public Class graduatoria_c
                 DTGrichieste.Columns(6).SortMode = DataGridViewColumnSortMode.NotSortable
                 DTGrichieste.Columns(7).SortMode = DataGridViewColumnSortMode.NotSortable
                 DTGrichieste.Columns(8).SortMode = DataGridViewColumnSortMode.NotSortable
-
-                Dim veromento As DataRowCollection = prova.Rows
 
             Catch scarico As Exception
 
@@ -319,8 +317,8 @@ Public Class graduatoria_c
             Try
                 totali.Fill(insiemedati, "provin")
                 connessione.Close()
-                Dim prova As DataTable = insiemedati.Tables("provin")
-                vista = prova.DefaultView
+                Dim tabella As DataTable = insiemedati.Tables("provin")
+                vista = tabella.DefaultView
                 DTGrichieste.DataSource = insiemedati
                 DTGrichieste.DataMember = "provin"
 
@@ -342,8 +340,6 @@ Public Class graduatoria_c
                 DTGrichieste.Columns(6).SortMode = DataGridViewColumnSortMode.NotSortable
                 DTGrichieste.Columns(7).SortMode = DataGridViewColumnSortMode.NotSortable
                 DTGrichieste.Columns(8).SortMode = DataGridViewColumnSortMode.NotSortable
-
-                Dim veromento As DataRowCollection = prova.Rows
 
             Catch scarico As Exception
 
@@ -389,8 +385,8 @@ Public Class graduatoria_c
             Try
                 totali.Fill(insiemedati, "comin")
                 connessione.Close()
-                Dim prova As DataTable = insiemedati.Tables("comin")
-                vista = prova.DefaultView
+                Dim tabella As DataTable = insiemedati.Tables("comin")
+                vista = tabella.DefaultView
                 DTGrichieste.DataSource = insiemedati
                 DTGrichieste.DataMember = "comin"
                 DTGrichieste.Columns(0).HeaderText = "Codice richiesta"
@@ -410,8 +406,6 @@ Public Class graduatoria_c
                 DTGrichieste.Columns(6).SortMode = DataGridViewColumnSortMode.NotSortable
                 DTGrichieste.Columns(7).SortMode = DataGridViewColumnSortMode.NotSortable
                 DTGrichieste.Columns(8).SortMode = DataGridViewColumnSortMode.NotSortable
-
-                Dim veromento As DataRowCollection = prova.Rows
 
             Catch scarico As Exception
 
@@ -852,10 +846,10 @@ Public Class graduatoria_c
         For cont = 1 To contributotot
             ' Column 8 is the "Contributo" column, bound to interventoscelto. A cell text that
             ' cannot convert to Single throws here, and the caller then shows its budget message.
-            Dim selezionario As Single = CSng(Me.DTGrichieste.Item(8, (cont - 1)).FormattedValue)
+            Dim contributoriga As Single = CSng(Me.DTGrichieste.Item(8, (cont - 1)).FormattedValue)
             ' The total is a Single compared against a Double budget, so very large or fractional
             ' sums are compared at single precision.
-            totalecontributo = selezionario + totalecontributo
+            totalecontributo = contributoriga + totalecontributo
 
             If totalecontributo <= contributogenerale Then
                 DTGrichieste.Rows(cont - 1).DefaultCellStyle.BackColor = Color.CornflowerBlue

@@ -65,7 +65,6 @@ Public Class inceptor_b
                 ' index 1, so DATI1 must keep codrich as its second column.
                 DTGupdate.Columns(0).Visible = False
                 DTGupdate.Columns(1).HeaderText = "Codice richiesta"
-                Dim riga As DataRowCollection = tabcodrich.Rows
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
@@ -133,7 +132,6 @@ Public Class inceptor_b
                     DTGnew.Columns(1).HeaderText = "Codice richiesta"
                     DTGnew.Columns(0).Visible = False
                     DTGnew.ReadOnly = True
-                    Dim riga1 As DataRowCollection = tablenew.Rows
 
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
@@ -321,7 +319,6 @@ Public Class inceptor_b
                 DTGupdate.DataSource = tabdatires
                 DTGupdate.DataMember = "codrich"
                 DTGnew.ReadOnly = True
-                Dim riga As DataRowCollection = tabcodrich.Rows
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)

@@ -85,7 +85,6 @@ Public Class inceptor_c
                 DTGupdate.Columns(0).Visible = False
                 DTGupdate.Columns(1).HeaderText = "Codice richiesta"
 
-                Dim riga As DataRowCollection = tabella.Rows
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
@@ -138,7 +137,6 @@ Public Class inceptor_c
                     DTGnew.Columns(0).Visible = False
                     DTGnew.ReadOnly = True
 
-                    Dim riga As DataRowCollection = tabella.Rows
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 End Try
@@ -791,7 +789,6 @@ Public Class inceptor_c
                 DTGupdate.DataMember = "codrich"
                 DTGnew.ReadOnly = True
 
-                Dim riga As DataRowCollection = tabella.Rows
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
@@ -1078,8 +1075,6 @@ Public Class inceptor_c
                 DTGupdate.ReadOnly = True
                 DTGupdate.Columns(1).HeaderText = "Codice richiesta"
                 DTGupdate.Columns(0).Visible = False
-
-                Dim riga As DataRowCollection = tabella.Rows
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
