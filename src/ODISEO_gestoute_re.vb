@@ -716,19 +716,19 @@ Public Class ITextEvents
         Dim p6 As Phrase = New Phrase("TIME:" & String.Format("{0:t}", DateTime.Now), baseFontBig)
         Dim pCell7 As PdfPCell = New PdfPCell(p6)
         'Set Alignment for each Cell
-        pCell1.HorizontalAlignment = 1
-        pCell2.HorizontalAlignment = 1
-        pCell3.HorizontalAlignment = 1
-        pCell4.HorizontalAlignment = 1
-        pCell5.HorizontalAlignment = 1
-        pCell6.HorizontalAlignment = 1
-        pCell7.HorizontalAlignment = 1
-        pCell2.VerticalAlignment = 6
-        pCell3.VerticalAlignment = 5
-        pCell4.VerticalAlignment = 4
-        pCell5.VerticalAlignment = 5
-        pCell6.VerticalAlignment = 5
-        pCell7.VerticalAlignment = 5
+        pCell1.HorizontalAlignment = Element.ALIGN_CENTER
+        pCell2.HorizontalAlignment = Element.ALIGN_CENTER
+        pCell3.HorizontalAlignment = Element.ALIGN_CENTER
+        pCell4.HorizontalAlignment = Element.ALIGN_CENTER
+        pCell5.HorizontalAlignment = Element.ALIGN_CENTER
+        pCell6.HorizontalAlignment = Element.ALIGN_CENTER
+        pCell7.HorizontalAlignment = Element.ALIGN_CENTER
+        pCell2.VerticalAlignment = Element.ALIGN_BOTTOM
+        pCell3.VerticalAlignment = Element.ALIGN_MIDDLE
+        pCell4.VerticalAlignment = Element.ALIGN_TOP
+        pCell5.VerticalAlignment = Element.ALIGN_MIDDLE
+        pCell6.VerticalAlignment = Element.ALIGN_MIDDLE
+        pCell7.VerticalAlignment = Element.ALIGN_MIDDLE
         'Set Colspan
         pCell4.Colspan = 3
         pCell1.Border = 0

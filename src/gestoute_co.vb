@@ -432,12 +432,12 @@ Public Class gestoute_co
         cell = New PdfPCell(New Paragraph("Comune di " & TLSnomeutente.Text & " - " & data, FontFactory.GetFont("Helvetica-Bold", 8)))
         cell.Padding = 2
         cell.BorderColor = New BaseColor(255, 255, 255)
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tabella_0.AddCell(cell)
         cell = New PdfPCell(New Phrase(" ", FontFactory.GetFont("Helvetica-Bold", 6)))
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
 		cell.BorderColor = New BaseColor(255, 255, 255)
 		tabella_0.AddCell(cell)
         doc2.Add(tabella_0)
@@ -448,17 +448,17 @@ Public Class gestoute_co
         cell.Padding = 5
         cell.SetLeading(3, 1)
         cell.BorderColor = New BaseColor(255, 255, 255)
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         tabella_1.AddCell(cell)
         cell = New PdfPCell(New Phrase("UTENZE COMUNALI", FontFactory.GetFont("Helvetica-Bold", 14)))
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         cell.BorderColor = New BaseColor(255, 255, 255)
         tabella_1.AddCell(cell)
         cell = New PdfPCell(New Phrase(" ", FontFactory.GetFont("Helvetica-Bold", 12)))
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         cell.BorderColor = New BaseColor(255, 255, 255)
         tabella_1.AddCell(cell)
         doc2.Add(tabella_1)
@@ -470,8 +470,8 @@ Public Class gestoute_co
         cell.BackgroundColor = New BaseColor(141, 179, 226)
         cell.Colspan = 12
         cell.Rowspan = 1
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         cell.PaddingBottom = 5
         tabella_2.AddCell(cell)
 
@@ -480,8 +480,8 @@ Public Class gestoute_co
         cell.BorderWidth = 0.5
         cell.Colspan = 2
         cell.BackgroundColor = New BaseColor(198, 217, 241)
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         cell.PaddingBottom = 5
         tabella_2.AddCell(cell)
 
@@ -490,8 +490,8 @@ Public Class gestoute_co
         cell.BorderWidth = 0.5
         cell.Colspan = 2
         cell.BackgroundColor = New BaseColor(198, 217, 241)
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         cell.PaddingBottom = 5
         tabella_2.AddCell(cell)
 
@@ -500,8 +500,8 @@ Public Class gestoute_co
         cell.BorderWidth = 0.5
         cell.Colspan = 2
         cell.BackgroundColor = New BaseColor(198, 217, 241)
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         cell.PaddingBottom = 5
         tabella_2.AddCell(cell)
 
@@ -510,8 +510,8 @@ Public Class gestoute_co
         cell.BorderWidth = 0.5
         cell.Colspan = 2
         cell.BackgroundColor = New BaseColor(198, 217, 241)
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         cell.PaddingBottom = 5
         tabella_2.AddCell(cell)
 
@@ -520,8 +520,8 @@ Public Class gestoute_co
         cell.BorderWidth = 0.5
         cell.Colspan = 2
         cell.BackgroundColor = New BaseColor(198, 217, 241)
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         cell.PaddingBottom = 5
         tabella_2.AddCell(cell)
 
@@ -530,8 +530,8 @@ Public Class gestoute_co
         cell.BorderWidth = 0.5
         cell.Colspan = 2
         cell.BackgroundColor = New BaseColor(198, 217, 241)
-        cell.HorizontalAlignment = 1
-        cell.VerticalAlignment = 5
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
+        cell.VerticalAlignment = Element.ALIGN_MIDDLE
         cell.PaddingBottom = 5
         tabella_2.AddCell(cell)
 
@@ -554,37 +554,37 @@ Public Class gestoute_co
 
 			cell = New PdfPCell(New Phrase(nome, FontFactory.GetFont("Helvetica", 8)))
 			cell.Colspan = 2
-			cell.HorizontalAlignment = 0
+			cell.HorizontalAlignment = Element.ALIGN_LEFT
 			cell.PaddingBottom = 5
 			tabella_body.AddCell(cell)
 
 			cell = New PdfPCell(New Phrase(cognome, FontFactory.GetFont("Helvetica", 8)))
 			cell.Colspan = 2
-			cell.HorizontalAlignment = 0
+			cell.HorizontalAlignment = Element.ALIGN_LEFT
 			cell.PaddingBottom = 5
 			tabella_body.AddCell(cell)
 
 			cell = New PdfPCell(New Phrase(cf, FontFactory.GetFont("Helvetica", 8)))
 			cell.Colspan = 2
-			cell.HorizontalAlignment = 0
+			cell.HorizontalAlignment = Element.ALIGN_LEFT
 			cell.PaddingBottom = 5
 			tabella_body.AddCell(cell)
 
 			cell = New PdfPCell(New Phrase(qualifica, FontFactory.GetFont("Helvetica", 8)))
 			cell.Colspan = 2
-			cell.HorizontalAlignment = 0
+			cell.HorizontalAlignment = Element.ALIGN_LEFT
 			cell.PaddingBottom = 5
 			tabella_body.AddCell(cell)
 
 			cell = New PdfPCell(New Phrase(telefono, FontFactory.GetFont("Helvetica", 8)))
 			cell.Colspan = 2
-			cell.HorizontalAlignment = 0
+			cell.HorizontalAlignment = Element.ALIGN_LEFT
 			cell.PaddingBottom = 5
 			tabella_body.AddCell(cell)
 
 			cell = New PdfPCell(New Phrase(email, FontFactory.GetFont("Helvetica", 8)))
 			cell.Colspan = 2
-			cell.HorizontalAlignment = 0
+			cell.HorizontalAlignment = Element.ALIGN_LEFT
 			cell.PaddingBottom = 5
 			tabella_body.AddCell(cell)
 

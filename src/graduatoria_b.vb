@@ -387,43 +387,43 @@ Public Class graduatoria_b
 
             cellF = New PdfPCell(New Phrase(x, FontFactory.GetFont("Helvetica", 7)))
             cellF.Colspan = 6
-            cellF.HorizontalAlignment = 0
+            cellF.HorizontalAlignment = Element.ALIGN_LEFT
             cellF.PaddingBottom = 5
             table4.AddCell(cellF)
 
             cellF = New PdfPCell(New Phrase(y, FontFactory.GetFont("Helvetica", 7)))
             cellF.Colspan = 3
-            cellF.HorizontalAlignment = 0
+            cellF.HorizontalAlignment = Element.ALIGN_LEFT
             cellF.PaddingBottom = 5
             table4.AddCell(cellF)
 
             cellF = New PdfPCell(New Phrase(z, FontFactory.GetFont("Helvetica", 7)))
             cellF.Colspan = 3
-            cellF.HorizontalAlignment = 0
+            cellF.HorizontalAlignment = Element.ALIGN_LEFT
             cellF.PaddingBottom = 5
             table4.AddCell(cellF)
 
             cellF = New PdfPCell(New Phrase(t, FontFactory.GetFont("Helvetica", 7)))
             cellF.Colspan = 2
-            cellF.HorizontalAlignment = 0
+            cellF.HorizontalAlignment = Element.ALIGN_LEFT
             cellF.PaddingBottom = 5
             table4.AddCell(cellF)
 
             cellF = New PdfPCell(New Phrase(w, FontFactory.GetFont("Helvetica", 7)))
             cellF.Colspan = 2
-            cellF.HorizontalAlignment = 0
+            cellF.HorizontalAlignment = Element.ALIGN_LEFT
             cellF.PaddingBottom = 5
             table4.AddCell(cellF)
 
             cellF = New PdfPCell(New Phrase(u, FontFactory.GetFont("Helvetica", 7)))
             cellF.Colspan = 2
-            cellF.HorizontalAlignment = 0
+            cellF.HorizontalAlignment = Element.ALIGN_LEFT
             cellF.PaddingBottom = 5
             table4.AddCell(cellF)
 
             cellF = New PdfPCell(New Phrase(v, FontFactory.GetFont("Helvetica", 7)))
             cellF.Colspan = 2
-            cellF.HorizontalAlignment = 0
+            cellF.HorizontalAlignment = Element.ALIGN_LEFT
             cellF.PaddingBottom = 5
             table4.AddCell(cellF)
 

@@ -313,109 +313,109 @@ Partial Public Class scheda_b
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 5
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase(TXBdenom.Text, FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 5
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase("destinato a ", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 5
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase(TXBdestin.Text, FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 5
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase("ubicato in codesto Comune in:", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 10
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase("frazione/località", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 2
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase(TXBfrazione.Text, FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 8
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase("via/piazza", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 2
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase(TXBviapiazza.Text, FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 6
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase("n.", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 1
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase(TXBcivico.Text, FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 1
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase("le cui coordinate geografiche (ED50 – UTM fuso 32-33) sono :", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 10
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase("E ", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 1
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase(TXBe.Text, FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 3
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase("N ", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 1
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase(TXBn.Text, FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 3
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase("fuso", FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 1
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         cella = New PdfPCell(New Phrase(TXBfuso.Text, FontFactory.GetFont("Helvetica")))
         cella.BorderColor = New BaseColor(255, 255, 255)
         cella.Colspan = 1
         cella.Rowspan = 1
-        cella.VerticalAlignment = 5
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         tabellaprinc2.AddCell(cella)
         document.Add(tabellaprinc2)
         document.Add(New Paragraph("   "))

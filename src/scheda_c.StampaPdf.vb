@@ -573,8 +573,7 @@ Partial Public Class scheda_c
 
         cell = New PdfPCell(New Phrase("CHIEDE", FontFactory.GetFont("Helvetica-Bold", 14)))
         cell.BorderColor = New BaseColor(255, 255, 255)
-        ' 1 is the value of Element.ALIGN_CENTER, so the heading is centred.
-        cell.HorizontalAlignment = 1
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
         cell.PaddingBottom = 5
         tab4.AddCell(cell)
 
@@ -935,7 +934,7 @@ Partial Public Class scheda_c
 
         cell = New PdfPCell(New Phrase("DICHIARA che:", FontFactory.GetFont("Helvetica-Bold", 14)))
         cell.BorderColor = New BaseColor(255, 255, 255)
-        cell.HorizontalAlignment = 1
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
         tab7.AddCell(cell)
         myDoc.Add(tab7)
 

@@ -73,14 +73,13 @@ Public Class sintesi_3
         cella.Padding = 2
         ' White borders stay invisible on the white page.
         cella.BorderColor = New BaseColor(255, 255, 255)
-        cella.HorizontalAlignment = 1
-        ' In iTextSharp, 1 is centre and 5 is middle. Further on, 0 is left.
-        cella.VerticalAlignment = 5
+        cella.HorizontalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         Gr1.AddCell(cella)
 
         cella = New PdfPCell(New Phrase(" ", FontFactory.GetFont("Helvetica-Bold", 6)))
-        cella.HorizontalAlignment = 1
-        cella.VerticalAlignment = 5
+        cella.HorizontalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         cella.BorderColor = New BaseColor(255, 255, 255)
         Gr1.AddCell(cella)
         MyDoc.Add(Gr1)
@@ -90,19 +89,19 @@ Public Class sintesi_3
 
         cella = New PdfPCell(New Phrase("Attuazione dell’articolo 11 del decreto legge 28 aprile 2009 n. 39, convertito, con modificazioni, dalla legge 24 giugno 2009, n. 77, O.C.D.P.C. n. 344 del 09/05/2016", FontFactory.GetFont("Helvetica-Bold", 8)))
         cella.BorderColor = New BaseColor(255, 255, 255)
-        cella.HorizontalAlignment = 1
-        cella.VerticalAlignment = 5
+        cella.HorizontalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         Gr0.AddCell(cella)
 
         cella = New PdfPCell(New Phrase("RICHIESTE UGUALI", FontFactory.GetFont("Helvetica-Bold", 14)))
-        cella.HorizontalAlignment = 1
-        cella.VerticalAlignment = 5
+        cella.HorizontalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         cella.BorderColor = New BaseColor(255, 255, 255)
         Gr0.AddCell(cella)
 
         cella = New PdfPCell(New Phrase(" ", FontFactory.GetFont("Helvetica-Bold", 12)))
-        cella.HorizontalAlignment = 1
-        cella.VerticalAlignment = 5
+        cella.HorizontalAlignment = Element.ALIGN_CENTER
+        cella.VerticalAlignment = Element.ALIGN_MIDDLE
         cella.BorderColor = New BaseColor(255, 255, 255)
         Gr0.AddCell(cella)
         MyDoc.Add(Gr0)
@@ -117,7 +116,7 @@ Public Class sintesi_3
         cella.BackgroundColor = New BaseColor(141, 179, 226)
         cella.Colspan = 10
         cella.Rowspan = 1
-        cella.HorizontalAlignment = 1
+        cella.HorizontalAlignment = Element.ALIGN_CENTER
         cella.PaddingBottom = 5
 
         Gr3.AddCell(cella)
@@ -126,28 +125,28 @@ Public Class sintesi_3
         cella.Colspan = 4
         cella.BackgroundColor = New BaseColor(198, 217, 241)
         cella.PaddingBottom = 5
-        cella.HorizontalAlignment = 1
+        cella.HorizontalAlignment = Element.ALIGN_CENTER
         Gr3.AddCell(cella)
 
         cella = New PdfPCell(New Phrase("Comune", FontFactory.GetFont("Helvetica-Bold", 7)))
         cella.BackgroundColor = New BaseColor(198, 217, 241)
         cella.PaddingBottom = 5
         cella.Colspan = 2
-        cella.HorizontalAlignment = 1
+        cella.HorizontalAlignment = Element.ALIGN_CENTER
         Gr3.AddCell(cella)
 
         cella = New PdfPCell(New Phrase("Nome", FontFactory.GetFont("Helvetica-Bold", 7)))
         cella.BackgroundColor = New BaseColor(198, 217, 241)
         cella.PaddingBottom = 5
         cella.Colspan = 2
-        cella.HorizontalAlignment = 1
+        cella.HorizontalAlignment = Element.ALIGN_CENTER
         Gr3.AddCell(cella)
 
         cella = New PdfPCell(New Phrase("Cognome", FontFactory.GetFont("Helvetica-Bold", 7)))
         cella.BackgroundColor = New BaseColor(198, 217, 241)
         cella.PaddingBottom = 5
         cella.Colspan = 2
-        cella.HorizontalAlignment = 1
+        cella.HorizontalAlignment = Element.ALIGN_CENTER
         Gr3.AddCell(cella)
         MyDoc.Add(Gr3)
 
@@ -173,25 +172,25 @@ Public Class sintesi_3
 
             cella = New PdfPCell(New Phrase(shead, FontFactory.GetFont("Helvetica", 7)))
             cella.Colspan = 4
-            cella.HorizontalAlignment = 0
+            cella.HorizontalAlignment = Element.ALIGN_LEFT
             cella.PaddingBottom = 5
             Gr1nd.AddCell(cella)
 
             cella = New PdfPCell(New Phrase(scod_fiscale, FontFactory.GetFont("Helvetica", 7)))
             cella.Colspan = 2
-            cella.HorizontalAlignment = 0
+            cella.HorizontalAlignment = Element.ALIGN_LEFT
             cella.PaddingBottom = 5
             Gr1nd.AddCell(cella)
 
             cella = New PdfPCell(New Phrase(Sind, FontFactory.GetFont("Helvetica", 7)))
             cella.Colspan = 2
-            cella.HorizontalAlignment = 0
+            cella.HorizontalAlignment = Element.ALIGN_LEFT
             cella.PaddingBottom = 5
             Gr1nd.AddCell(cella)
 
             cella = New PdfPCell(New Phrase(scogn, FontFactory.GetFont("Helvetica", 7)))
             cella.Colspan = 2
-            cella.HorizontalAlignment = 0
+            cella.HorizontalAlignment = Element.ALIGN_LEFT
             cella.PaddingBottom = 5
             Gr1nd.AddCell(cella)
 
