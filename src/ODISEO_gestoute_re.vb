@@ -626,7 +626,7 @@ Public Class gestoute_re
     Private Sub TXBcognome_Keypress(ByVal sender As Object, ByVal E As System.Windows.Forms.KeyPressEventArgs) Handles TXBcognome.KeyPress, TXBnome.KeyPress
         Dim num As Short
         num = Asc(E.KeyChar)
-        If num < 65 And num <> 8 And num <> 32 And num <> 39 Then
+        If num < Keys.A And num <> Keys.Back And num <> Keys.Space And num <> 39 Then
             num = 0
         ElseIf num > 90 And num < 97 Then
             num = 0
@@ -641,9 +641,9 @@ Public Class gestoute_re
     Private Sub TXBrecapito_Keypress(ByVal sender As Object, ByVal E As System.Windows.Forms.KeyPressEventArgs) Handles TXBrecapito.KeyPress
         Dim num As Short
         num = Asc(E.KeyChar)
-        If num < 48 And num <> 8 And num <> 32 Then
+        If num < Keys.D0 And num <> Keys.Back And num <> Keys.Space Then
             num = 0
-        ElseIf num > 57 Then
+        ElseIf num > Keys.D9 Then
             num = 0
         End If
         E.KeyChar = Chr(num)

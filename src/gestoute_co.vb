@@ -601,7 +601,7 @@ Public Class gestoute_co
     Private Sub TXBcognome_Keypress(sender As Object, e As KeyPressEventArgs) Handles TXBnome.KeyPress, TXBcognome.KeyPress
         Dim AsciiCode As Short
         AsciiCode = Asc(e.KeyChar)
-        If AsciiCode < 65 And AsciiCode <> 8 And AsciiCode <> 32 And AsciiCode <> 39 Then AsciiCode = 0
+        If AsciiCode < Keys.A And AsciiCode <> Keys.Back And AsciiCode <> Keys.Space And AsciiCode <> 39 Then AsciiCode = 0
         If AsciiCode > 90 And AsciiCode < 97 Then AsciiCode = 0
         If AsciiCode > 122 Then AsciiCode = 0
         e.KeyChar = Chr(AsciiCode)
@@ -610,8 +610,8 @@ Public Class gestoute_co
 	Private Sub TXBrecapito_Keypress(sender As Object, e As KeyPressEventArgs) Handles TXBrecapito.KeyPress
 		Dim AsciiCode As Short = Nothing
 		AsciiCode = Asc(e.KeyChar)
-		If AsciiCode < 48 And AsciiCode <> 8 And AsciiCode <> 32 Then AsciiCode = 0
-		If AsciiCode > 57 Then AsciiCode = 0
+		If AsciiCode < Keys.D0 And AsciiCode <> Keys.Back And AsciiCode <> Keys.Space Then AsciiCode = 0
+		If AsciiCode > Keys.D9 Then AsciiCode = 0
 		e.KeyChar = Chr(AsciiCode)
 	End Sub
 End Class

@@ -873,10 +873,10 @@ Public Class graduatoria_b
         ' Lets through digits (48 to 57), Backspace, '.', ',' and code 24. Any other key becomes
         ' Chr(0), which the text box does not insert. '.' and ',' are below 48, so they never
         ' reach the check above 57.
-        If Tasto < 48 And Tasto <> 24 And Tasto <> Keys.Back And e.KeyChar <> "." And e.KeyChar <> "," Then
+        If Tasto < Keys.D0 And Tasto <> 24 And Tasto <> Keys.Back And e.KeyChar <> "." And e.KeyChar <> "," Then
             Tasto = 0
         Else
-            If Tasto > 57 Then Tasto = 0
+            If Tasto > Keys.D9 Then Tasto = 0
         End If
 
         e.KeyChar = Chr(Tasto)

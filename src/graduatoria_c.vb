@@ -885,12 +885,12 @@ Public Class graduatoria_c
         ' Codes below 48 are rejected except backspace (8), 24, "." and ",", because those last
         ' two sit below the digit range. Codes above 57 are rejected too, so only the digits 48 to
         ' 57 pass among the higher codes.
-        miagaby = mioCara < 48 And mioCara <> 24 And mioCara <> 8 And e.KeyChar <> "." And e.KeyChar <> ","
+        miagaby = mioCara < Keys.D0 And mioCara <> 24 And mioCara <> Keys.Back And e.KeyChar <> "." And e.KeyChar <> ","
 
         If miagaby Then
             ' A rejected key is replaced by character 0 instead of being marked as handled.
             mioCara = 0
-        ElseIf mioCara > 57 Then
+        ElseIf mioCara > Keys.D9 Then
             mioCara = 0
         End If
         e.KeyChar = Chr(mioCara)

@@ -538,9 +538,9 @@ Partial Public Class scheda_c
         ik_ascii = Asc(e.KeyChar)
 
         ' Only allow the digits 0 through 9, Ctrl+X and backspace
-        If ik_ascii < 48 And ik_ascii <> 24 And ik_ascii <> System.Windows.Forms.Keys.Back Then
+        If ik_ascii < Keys.D0 And ik_ascii <> 24 And ik_ascii <> System.Windows.Forms.Keys.Back Then
             ik_ascii = 0
-        ElseIf ik_ascii > 57 Then
+        ElseIf ik_ascii > Keys.D9 Then
             ik_ascii = 0
         End If
         ' This sends ik_ascii back to the sender
@@ -560,9 +560,9 @@ Partial Public Class scheda_c
         ik_ascii = Asc(e.KeyChar)
 
         ' Only allow the digits 0 through 9, the comma, Ctrl+X and backspace
-        If ik_ascii < 48 And ik_ascii <> 24 And ik_ascii <> System.Windows.Forms.Keys.Back And e.KeyChar <> "," Then
+        If ik_ascii < Keys.D0 And ik_ascii <> 24 And ik_ascii <> System.Windows.Forms.Keys.Back And e.KeyChar <> "," Then
             ik_ascii = 0
-        ElseIf ik_ascii > 57 Then
+        ElseIf ik_ascii > Keys.D9 Then
             ik_ascii = 0
         End If
         ' A comma is refused as the first character, and a second one once a comma is already
@@ -587,9 +587,9 @@ Partial Public Class scheda_c
         ik_ascii = Asc(e.KeyChar)
 
         ' Only allow the digits 0 through 9, the comma, Ctrl+X and backspace
-        If ik_ascii < 48 And ik_ascii <> 24 And ik_ascii <> System.Windows.Forms.Keys.Back And e.KeyChar <> "," Then
+        If ik_ascii < Keys.D0 And ik_ascii <> 24 And ik_ascii <> System.Windows.Forms.Keys.Back And e.KeyChar <> "," Then
             ik_ascii = 0
-        ElseIf ik_ascii > 57 Then
+        ElseIf ik_ascii > Keys.D9 Then
             ik_ascii = 0
         End If
         If TXBmq_arte.TextLength = 0 And ik_ascii = 44 Then
@@ -612,9 +612,9 @@ Partial Public Class scheda_c
         ik_ascii = Asc(e.KeyChar)
 
         ' Only allow the digits 0 through 9, the comma, Ctrl+X and backspace
-        If ik_ascii < 48 And ik_ascii <> 24 And ik_ascii <> System.Windows.Forms.Keys.Back And e.KeyChar <> "," Then
+        If ik_ascii < Keys.D0 And ik_ascii <> 24 And ik_ascii <> System.Windows.Forms.Keys.Back And e.KeyChar <> "," Then
             ik_ascii = 0
-        ElseIf ik_ascii > 57 Then
+        ElseIf ik_ascii > Keys.D9 Then
             ik_ascii = 0
         End If
         If TXBmq_prod.TextLength = 0 And ik_ascii = 44 Then
