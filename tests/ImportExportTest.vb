@@ -1,4 +1,4 @@
-' Esportazione e importazione dei database delle richieste (issue 9): main copia il file della
+' Esportazione e importazione dei database delle richieste: main copia il file della
 ' categoria dove dice il dialogo; inceptor_b e inceptor_c uniscono un file esportato a quello del
 ' programma.
 Imports System.IO
