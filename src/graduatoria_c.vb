@@ -426,8 +426,8 @@ Public Class graduatoria_c
         ' salgrad_c and stampaPDF all walk row by row, which is why Salva and the budget button
         ' are only enabled from here.
         DTGrichieste.Sort(DTGrichieste.Columns(7), System.ComponentModel.ListSortDirection.Descending)
-        BTTsalva.Enabled = CBool("True")
-        BTTammessi.Enabled = CBool("True")
+        BTTsalva.Enabled = True
+        BTTammessi.Enabled = True
 
     End Sub
     Private Sub BTTammessi_Click(sender As System.Object, e As System.EventArgs) Handles BTTammessi.Click
@@ -455,7 +455,7 @@ Public Class graduatoria_c
             salgrad_c()
         End If
         ' Printing is enabled whether or not the save was confirmed.
-        BTTstampa2.Enabled = CBool("True")
+        BTTstampa2.Enabled = True
     End Sub
 
     Private Sub salgrad_c()
@@ -561,7 +561,7 @@ Public Class graduatoria_c
         mioPath = Application.StartupPath() & "\"
 
         ' stampaPDF writes into this folder, so it has to exist before the file stream is created.
-        If Directory.Exists(mioPath & "graduatoria_regionale_c") = CBool("True") Then
+        If Directory.Exists(mioPath & "graduatoria_regionale_c") = True Then
 
             stampaPDF()
         Else
@@ -617,7 +617,7 @@ Public Class graduatoria_c
             ' page.
             .HeaderRows = 1
 
-            celltestata = New PdfPCell(New Paragraph(CStr("Regione " & Me.CMBregione.Text & " - " & dataodierna2), FontFactory.GetFont("Helvetica-Bold", 8)))
+            celltestata = New PdfPCell(New Paragraph("Regione " & Me.CMBregione.Text & " - " & dataodierna2, FontFactory.GetFont("Helvetica-Bold", 8)))
             celltestata.Padding = 2
 
             celltestata.BorderColor = New BaseColor(255, 255, 255)
@@ -636,7 +636,7 @@ Public Class graduatoria_c
         Dim miatesta2 As New PdfPTable(1)
         With miatesta2
             .WidthPercentage = 100
-            cellmiadata = New PdfPCell(New Phrase(CStr("Attuazione dell’articolo 11 del decreto legge 28 aprile 2009 n. 39, convertito, con modificazioni, dalla legge 24 giugno 2009, n. 77, O.C.D.P.C. n. 344 del 09/05/2016"), FontFactory.GetFont("Helvetica-Bold", 8)))
+            cellmiadata = New PdfPCell(New Phrase("Attuazione dell’articolo 11 del decreto legge 28 aprile 2009 n. 39, convertito, con modificazioni, dalla legge 24 giugno 2009, n. 77, O.C.D.P.C. n. 344 del 09/05/2016", FontFactory.GetFont("Helvetica-Bold", 8)))
             cellmiadata.Padding = 5
             cellmiadata.SetLeading(3, 1)
             cellmiadata.BorderColor = New BaseColor(255, 255, 255)
@@ -865,14 +865,14 @@ Public Class graduatoria_c
     Private Sub ContributoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
 
         DTGrichieste.Sort(DTGrichieste.Columns(6), System.ComponentModel.ListSortDirection.Descending)
-        BTTsalva.Enabled = CBool("True")
-        BTTammessi.Enabled = CBool("True")
+        BTTsalva.Enabled = True
+        BTTammessi.Enabled = True
 
     End Sub
     Private Sub ImportoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
         DTGrichieste.Sort(DTGrichieste.Columns(8), System.ComponentModel.ListSortDirection.Descending)
-        BTTsalva.Enabled = CBool("True")
-        BTTammessi.Enabled = CBool("True")
+        BTTsalva.Enabled = True
+        BTTammessi.Enabled = True
 
     End Sub
 
