@@ -690,7 +690,7 @@ Public Class DB
 
         ' These hold GetValue results as strings. The Select statements below compare them with
         ' numbers, which converts them back.
-        Dim cmbURL1, cmbURL2, cmbURL3, cmbURL4, cmbURL5, cmbURL6, cmbURL7, cmbURL8, cmbURL9, intpiano, intsgomb, intscelta As String
+        Dim uso_ab, uso_ar, uso_pr, dich_1, dich_1_1, dich_1_2, dich_2, dich_3, dich_4, intpiano, intsgomb, intscelta As String
 
         ' crea l'oggetto connessione e l'oggetto comando
         Conn = New OleDb.OleDbConnection(sConnectionString)
@@ -823,22 +823,22 @@ Public Class DB
                     caricascheda_c.TXBpar4e.Text() = Reader.GetString(65)
                     caricascheda_c.TXBpar4f.Text() = Reader.GetString(66)
                     caricascheda_c.TXBpar4g.Text() = Reader.GetString(67)
-                    cmbURL1 = Reader.GetValue(68)
-                    Select Case cmbURL1
+                    uso_ab = Reader.GetValue(68)
+                    Select Case uso_ab
                         Case 0
                             caricascheda_c.CKBabit.Checked = "FALSE"
                         Case 1
                             caricascheda_c.CKBabit.Checked = "TRUE"
                     End Select
-                    cmbURL2 = Reader.GetValue(69)
-                    Select Case cmbURL2
+                    uso_ar = Reader.GetValue(69)
+                    Select Case uso_ar
                         Case 0
                             caricascheda_c.CKBarte.Checked = "FALSE"
                         Case 1
                             caricascheda_c.CKBarte.Checked = "TRUE"
                     End Select
-                    cmbURL3 = Reader.GetValue(70)
-                    Select Case cmbURL3
+                    uso_pr = Reader.GetValue(70)
+                    Select Case uso_pr
                         Case 0
                             caricascheda_c.CKBprod.Checked = "FALSE"
                         Case 1
@@ -902,15 +902,15 @@ Public Class DB
                         Case 8
                             caricascheda_c.RBT1984.Checked = "true"
                     End Select
-                    cmbURL4 = Reader.GetValue(84)
-                    Select Case cmbURL4
+                    dich_1 = Reader.GetValue(84)
+                    Select Case dich_1
                         Case 0
                             caricascheda_c.CKBdich1.Checked = "FALSE"
                         Case 1
                             caricascheda_c.CKBdich1.Checked = "true"
                     End Select
-                    cmbURL5 = Reader.GetValue(85)
-                    Select Case cmbURL5
+                    dich_1_1 = Reader.GetValue(85)
+                    Select Case dich_1_1
                         ' Only code 2 enables GRBlav2. Code 1 leaves it as the form set it.
                         Case 1
                             caricascheda_c.RBTsilav.Checked = "true"
@@ -918,8 +918,8 @@ Public Class DB
                             caricascheda_c.RBTnolav.Checked = "true"
                             caricascheda_c.GRBlav2.Enabled = "true"
                     End Select
-                    cmbURL6 = Reader.GetValue(86)
-                    Select Case cmbURL6
+                    dich_1_2 = Reader.GetValue(86)
+                    Select Case dich_1_2
                         ' Case "" must stay ahead of the numeric cases. Comparing an empty string
                         ' with 1 converts it to a number, which throws and ends the whole fill at
                         ' this column.
@@ -932,22 +932,22 @@ Public Class DB
                             caricascheda_c.RBTnoconcl.Checked = "true"
                     End Select
                     caricascheda_c.DTPconcl.Value = Reader.GetDateTime(87)
-                    cmbURL7 = Reader.GetValue(88)
-                    Select Case cmbURL7
+                    dich_2 = Reader.GetValue(88)
+                    Select Case dich_2
                         Case 0
                             caricascheda_c.CKBdich2.Checked = "FALSE"
                         Case 1
                             caricascheda_c.CKBdich2.Checked = "TRUE"
                     End Select
-                    cmbURL8 = Reader.GetValue(89)
-                    Select Case cmbURL8
+                    dich_3 = Reader.GetValue(89)
+                    Select Case dich_3
                         Case 0
                             caricascheda_c.CKBdich3.Checked = "FALSE"
                         Case 1
                             caricascheda_c.CKBdich3.Checked = "TRUE"
                     End Select
-                    cmbURL9 = Reader.GetValue(90)
-                    Select Case cmbURL9
+                    dich_4 = Reader.GetValue(90)
+                    Select Case dich_4
                         Case 0
                             caricascheda_c.CKBdich4.Checked = "FALSE"
                         Case 1
