@@ -592,9 +592,9 @@ Partial Public Class scheda_c
         ' improvement (bx). Keep each box cell directly before its label.
         Dim tab5 As New PdfPTable(20)
         tab5.WidthPercentage = 100
-        Dim w As String = RBTraff.Checked
-        Dim bx As String = RBTmig.Checked
-        Dim x As String = RBTdem.Checked
+        Dim w As String = " "
+        Dim bx As String = " "
+        Dim x As String = " "
 
         ' One X marks the chosen intervention type; the other two boxes get a single space.
         If RBTraff.Checked = "true" Then
@@ -613,10 +613,6 @@ Partial Public Class scheda_c
                     x = "X"
                     w = " "
                     bx = " "
-                Else
-                    w = " "
-                    bx = " "
-                    x = " "
                 End If
 
             End If
@@ -751,8 +747,8 @@ Partial Public Class scheda_c
         Dim tabb As New PdfPTable(20)
         tabb.WidthPercentage = 100
 
-        Dim zf As String = RBTcatfab.Checked
-        Dim ff As String = RBTcatter.Checked
+        Dim zf As String = " "
+        Dim ff As String = " "
 
         If RBTcatfab.Checked = "true" Then
             zf = "X"
@@ -762,9 +758,6 @@ Partial Public Class scheda_c
             If RBTcatter.Checked = "true" Then
                 ff = "X"
                 zf = " "
-            Else
-                zf = " "
-                ff = " "
             End If
 
         End If
@@ -1091,7 +1084,7 @@ Partial Public Class scheda_c
         Dim tip As String
 
 
-        tp = RBT1919.Checked Or RBT1920.Checked Or RBT1946.Checked Or RBT1946.Checked Or RBT1962.Checked Or RBT1972.Checked Or RBT1982.Checked Or RBT1984.Checked
+        tp = " "
 
 
         ' The period text comes from the first checked period button in this order and is printed
@@ -1123,8 +1116,6 @@ Partial Public Class scheda_c
 
                                 If RBT1984.Checked = "true" Then
                                     tp = "dopo il 1984"
-                                Else
-                                    tp = " "
                                 End If
 
                             End If
@@ -1139,7 +1130,7 @@ Partial Public Class scheda_c
 
         End If
 
-        tip = RBTcls.Checked Or RBTmurat.Checked Or RBTacc.Checked
+        tip = " "
 
         ' The building type text comes from the first checked type button in this order.
         If RBTcls.Checked = "true" Then
@@ -1152,8 +1143,6 @@ Partial Public Class scheda_c
 
                 If RBTacc.Checked = "true" Then
                     tip = "acciaio"
-                Else
-                    tip = " "
                 End If
 
             End If
@@ -1346,8 +1335,8 @@ Partial Public Class scheda_c
         Dim tab11 As New PdfPTable(20)
         tab11.WidthPercentage = 100
 
-        Dim vc As String = RBTsiclass.Checked
-        Dim nz As String = RBTnoclass.Checked
+        Dim vc As String = " "
+        Dim nz As String = " "
 
         If RBTsiclass.Checked = "true" Then
             vc = "X"
@@ -1357,9 +1346,6 @@ Partial Public Class scheda_c
             If RBTnoclass.Checked = "true" Then
                 nz = "X"
                 vc = " "
-            Else
-                vc = " "
-                nz = " "
             End If
 
         End If
@@ -1399,8 +1385,8 @@ Partial Public Class scheda_c
         Dim tab12 As New PdfPTable(20)
         tab12.WidthPercentage = 100
 
-        Dim tg As String = RBTsipiano.Checked
-        Dim tf As String = RBTnopiano.Checked
+        Dim tg As String = " "
+        Dim tf As String = " "
         If RBTsipiano.Checked = "true" Then
             tg = "X"
             tf = " "
@@ -1409,9 +1395,6 @@ Partial Public Class scheda_c
             If RBTnopiano.Checked = "true" Then
                 tf = "X"
                 tg = " "
-            Else
-                tg = " "
-                tf = " "
             End If
 
         End If
@@ -1464,8 +1447,8 @@ Partial Public Class scheda_c
         Dim tab13 As New PdfPTable(20)
         tab13.WidthPercentage = 100
 
-        Dim nq As String = RBTsisgomb.Checked
-        Dim yp As String = RBTnosgomb.Checked
+        Dim nq As String = " "
+        Dim yp As String = " "
 
         If RBTsisgomb.Checked = "true" Then
             nq = "X"
@@ -1475,9 +1458,6 @@ Partial Public Class scheda_c
             If RBTnosgomb.Checked = "true" Then
                 yp = "X"
                 nq = " "
-            Else
-                nq = " "
-                yp = " "
             End If
 
         End If
