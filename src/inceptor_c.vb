@@ -163,7 +163,8 @@ Public Class inceptor_c
         Dim numnuove As Integer = DTGnew.Rows.Count()
         Dim numvecchie As Integer = DTGupdate.Rows.Count()
 
-        'Aggiunta delle colonne all'oggetto
+        'Aggiunta delle colonne all'oggetto; quelle di un file scelto prima vengono tolte con le loro righe
+        DTGuguali.Columns.Clear()
         DTGuguali.Columns.Add(0, "Codice richiesta")
         DTGuguali.Columns.Add(1, "Comune")
         DTGuguali.Columns.Add(2, "Nome")
@@ -354,6 +355,7 @@ Public Class inceptor_c
             tabella = myset.Tables("codrich")
             Dim myopentab As DataView = tabella.DefaultView
             Dim cod As DataColumn = tabella.Columns(2)
+            DTGappoggio.Columns.Clear()
             DTGappoggio.DataSource = myset
             DTGappoggio.DataMember = "codrich"
             DTGappoggio.Columns(0).HeaderText = "Codice richiesta"
@@ -371,7 +373,11 @@ Public Class inceptor_c
         DTGappoggio.Columns.Add(22, "punt_3")
         DTGappoggio.Columns.Add(23, "controllo")
 
-        'Le linee che seguono servono per allargare le colonne e chiarire meglio le informazioni che il programma deve gestire
+        'Le linee che seguono servono per allargare le colonne e chiarire meglio le informazioni che il programma deve gestire; le liste di un accodamento precedente vengono tolte
+        DTGmodif.Columns.Clear()
+        DTGnonimp.Columns.Clear()
+        TXBagg.Text = "0"
+        TXBnon.Text = "0"
         DTGmodif.Columns.Add(0, "Codice richiesta")
         DTGmodif.Columns.Add(1, "Comune")
         DTGmodif.Columns.Add(2, "Nome")
@@ -589,7 +595,7 @@ Public Class inceptor_c
             If DTGnew.Columns.Contains("procura") Then
                 procura = DTGnew("procura", i).FormattedValue
             End If
-            If DTGnew.Columns.Contains("data_pr") Then
+            If DTGnew.Columns.Contains("data_pr") AndAlso DTGnew("data_pr", i).FormattedValue <> "" Then
                 data_pr = DTGnew("data_pr", i).FormattedValue
             Else
                 data_pr = "02/01/1900"
@@ -600,7 +606,7 @@ Public Class inceptor_c
             If DTGnew.Columns.Contains("reper") Then
                 reper = DTGnew("reper", i).FormattedValue
             End If
-            If DTGnew.Columns.Contains("data_rep") Then
+            If DTGnew.Columns.Contains("data_rep") AndAlso DTGnew("data_rep", i).FormattedValue <> "" Then
                 data_rep = DTGnew("data_rep", i).FormattedValue
             Else
                 data_rep = "02/01/1900"
@@ -675,7 +681,7 @@ Public Class inceptor_c
             If DTGnew.Columns.Contains("dich_1_2") Then
                 dich1_2 = DTGnew("dich_1_2", i).FormattedValue
             End If
-            If DTGnew.Columns.Contains("data_1_2") Then
+            If DTGnew.Columns.Contains("data_1_2") AndAlso DTGnew("data_1_2", i).FormattedValue <> "" Then
                 data1_2 = DTGnew("data_1_2", i).FormattedValue
             Else
                 data1_2 = "02/01/1900"
@@ -714,9 +720,13 @@ Public Class inceptor_c
             responsabile = DTGnew("responsabile", i).FormattedValue
             responsabilemodifiche = DTGnew("responsabilemodifica", i).FormattedValue
 
-            Dim sqlstring2 As String = "INSERT into DATI1 (codrich,regin,provin,comin,datin,livello,classif,declassif,Nome,Cognome,datana,regna,provna,comna,regre,provre,comre,viare,civicore,codfis,qualità,prod_qu,procura,data_pr,notaio,reper,data_rep,rag_soc,sede_leg,via_sede,cf_sede,intervento,frazione,viapiazza,civicoch,censito,foglio1,particella1a,particella1b,particella1c,particella1d,particella1e,particella1f,particella1g,foglio2,particella2a,particella2b,particella2c,particella2d,particella2e,particella2f,particella2g,foglio3,particella3a,particella3b,particella3c,particella3d,particella3e,particella3f,particella3g,foglio4,particella4a,particella4b,particella4c,particella4d,particella4e,particella4f,particella4g,uso_ab,uso_ar,uso_pr,unita_ab,noccup_ab,mq_ab,unita_ar,noccup_ar,mq_ar,unita_pr,noccup_pr,mq_pr,tipologia,superficie,annoreal,epoca,dich_1,dich_1_1,dich_1_2,data_1_2,dich_2,dich_3,dich_4,dich_5,dich_5_1,dich_6,dich_6_1,datapiano,dich_7,dich_7_1,datasgomb,protocollo,dich_8,dich_9,raffeuro,migleuro,demoleuro,puntraff,puntmigl,puntdemol,scelta,interventoscelto,punteggioscelto,nomeprivacy,privacy,responsabile) " _
-& "SELECT '" & codice & "','" & Trim(Replace(codcori, "'", "''")) & "','" & Trim(Replace(provincor, "'", "''")) & "','" & Trim(Replace(comune, "'", "''")) & "','" & datain & "','" & grado & "','" & classif & "','" & declassif & "','" & Trim(Replace(nome, "'", "''")) & "','" & Trim(Replace(cognome, "'", "''")) & "','" & data_na & "','" & Trim(Replace(regest, "'", "''")) & "','" & Trim(Replace(provest, "'", "''")) & "','" & Trim(Replace(comgest, "'", "''")) & "','" & Trim(Replace(regnat, "'", "''")) & "','" & Trim(Replace(provfis, "'", "''")) & "','" & Trim(Replace(comnat, "'", "''")) & "','" & Trim(Replace(vianat, "'", "''")) & "','" & civicon & "','" & condfis & "','" & qualita & "','" & Trim(Replace(prod_qu, "'", "''")) & "','" & Trim(Replace(procura, "'", "''")) & "','" & data_pr & "','" & Trim(Replace(notaio, "'", "''")) & "','" & Trim(Replace(reper, "'", "''")) & "','" & data_rep & "','" & Trim(Replace(rag_soc, "'", "''")) & "','" & Trim(Replace(sede_leg, "'", "''")) & "','" & Trim(Replace(via_sede, "'", "''")) & "','" & Trim(Replace(codfis_2, "'", "''")) & "','" & intervento & "','" & Trim(Replace(frazione, "'", "''")) & "','" & Trim(Replace(viapiazza, "'", "''")) & "','" & civicoch & "','" & censcheda & "','" & foglio1 & "','" & particella1a & "','" & particella1b & "','" & particella1c & "','" & particella1d & "','" & particella1e & "','" & particella1f & "','" & particella1g & "','" & foglio2 & "','" & particella2a & "','" & particella2b & "','" & particella2c & "','" & particella2d & "','" & particella2e & "','" & particella2f & "','" & particella2g & "','" & foglio3 & "','" & particella3a & "','" & particella3b & "','" & particella3c & "','" & particella3d & "','" & particella3e & "','" & particella3f & "','" & particella3g & "','" & foglio4 & "','" & particella4a & "','" & particella4b & "','" & particella4c & "','" & particella4d & "','" & particella4e & "','" & particella4f & "','" & particella4g & "','" & usoab & "','" & usoar & "','" & usopr & "','" & unitab & "','" & nocccab & "','" & mqab & "','" & unitar & "','" & noccar & "','" & mqar & "','" & unitpr & "','" & nocepr & "','" & mqpr & "','" & tipologia & "','" & supfis & "','" & annoreal & "','" & epoca & "','" & dich1 & "','" & dich1_1 & "','" & dich1_2 & "','" & data1_2 & "','" & dich2 & "','" & dich3 & "','" & dich4 & "','" & dich5 & "','" & dich5_1 & "','" & dich6 & "','" & dich6_1 & "','" & datapiano & "','" & dich7 & "','" & dich7_1 & "','" & datasemb & "','" & protocollo & "','" & dich8 & "','" & dich9 & "','" & raffeuro & "','" & migleuro & "','" & demoleuro & "','" & puntraff & "','" & puntmigl & "','" & puntdemol & "','" & codinterv & "','" & interventoscelto & "','" & punteggiores & "','" & Trim(Replace(nomeprivacy, "'", "''")) & "','" & priv & "','" & Trim(Replace(responsabile, "'", "''")) & "'"
+            Dim sqlstring2 As String = "INSERT into DATI1 (codrich,regin,provin,comin,datin,livello,classif,declassif,Nome,Cognome,datana,regna,provna,comna,regre,provre,comre,viare,civicore,codfis,qualità,prod_qu,procura,data_pr,notaio,reper,data_rep,rag_soc,sede_leg,via_sede,cf_sede,intervento,frazione,viapiazza,civicoch,censito,foglio1,particella1a,particella1b,particella1c,particella1d,particella1e,particella1f,particella1g,foglio2,particella2a,particella2b,particella2c,particella2d,particella2e,particella2f,particella2g,foglio3,particella3a,particella3b,particella3c,particella3d,particella3e,particella3f,particella3g,foglio4,particella4a,particella4b,particella4c,particella4d,particella4e,particella4f,particella4g,uso_ab,uso_ar,uso_pr,unita_ab,noccup_ab,mq_ab,unita_ar,noccup_ar,mq_ar,unita_pr,noccup_pr,mq_pr,tipologia,superficie,annoreal,epoca,dich_1,dich_1_1,dich_1_2,data_1_2,dich_2,dich_3,dich_4,dich_5,dich_5_1,dich_6,dich_6_1,datapiano,dich_7,dich_7_1,datasgomb,protocollo,dich_8,dich_9,raffeuro,migleuro,demoleuro,puntraff,puntmigl,puntdemol,scelta,interventoscelto,punteggioscelto,nomeprivacy,privacy,responsabile,responsabilemodifica) " _
+& "VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
             Dim dbcommand2 As New OleDbCommand(sqlstring2, objconnect)
+            ' OleDb binds the ? marks by position, so the values follow the order of the column list.
+            For Each valore As Object In New Object() {codice, Trim(codcori), Trim(provincor), Trim(comune), datain, grado, classif, declassif, Trim(nome), Trim(cognome), data_na, Trim(regest), Trim(provest), Trim(comgest), Trim(regnat), Trim(provfis), Trim(comnat), Trim(vianat), civicon, condfis, qualita, Trim(prod_qu), Trim(procura), data_pr, Trim(notaio), Trim(reper), data_rep, Trim(rag_soc), Trim(sede_leg), Trim(via_sede), Trim(codfis_2), intervento, Trim(frazione), Trim(viapiazza), civicoch, censcheda, foglio1, particella1a, particella1b, particella1c, particella1d, particella1e, particella1f, particella1g, foglio2, particella2a, particella2b, particella2c, particella2d, particella2e, particella2f, particella2g, foglio3, particella3a, particella3b, particella3c, particella3d, particella3e, particella3f, particella3g, foglio4, particella4a, particella4b, particella4c, particella4d, particella4e, particella4f, particella4g, usoab, usoar, usopr, unitab, nocccab, mqab, unitar, noccar, mqar, unitpr, nocepr, mqpr, tipologia, supfis, annoreal, epoca, dich1, dich1_1, dich1_2, data1_2, dich2, dich3, dich4, dich5, dich5_1, dich6, dich6_1, datapiano, dich7, dich7_1, datasemb, protocollo, dich8, dich9, raffeuro, migleuro, demoleuro, puntraff, puntmigl, puntdemol, codinterv, interventoscelto, punteggiores, Trim(nomeprivacy), priv, Trim(responsabile), responsabilemodifiche}
+                dbcommand2.Parameters.AddWithValue("?", CStr(valore))
+            Next
 
             Try
                 objconnect.Open()
@@ -970,9 +980,13 @@ Public Class inceptor_c
             responsabile = DTGupdate("responsabile", i).FormattedValue
             responsabilemodifiche = DTGupdate("responsabilemodifica", i).FormattedValue
 
-            Dim sqlstring2 As String = "INSERT into DATI1 (codrich,regin,provin,comin,datin,livello,classif,declassif,Nome,Cognome,datana,regna,provna,comna,regre,provre,comre,viare,civicore,codfis,qualità,prod_qu,procura,data_pr,notaio,reper,data_rep,rag_soc,sede_leg,via_sede,cf_sede,intervento,frazione,viapiazza,civicoch,censito,foglio1,particella1a,particella1b,particella1c,particella1d,particella1e,particella1f,particella1g,foglio2,particella2a,particella2b,particella2c,particella2d,particella2e,particella2f,particella2g,foglio3,particella3a,particella3b,particella3c,particella3d,particella3e,particella3f,particella3g,foglio4,particella4a,particella4b,particella4c,particella4d,particella4e,particella4f,particella4g,uso_ab,uso_ar,uso_pr,unita_ab,noccup_ab,mq_ab,unita_ar,noccup_ar,mq_ar,unita_pr,noccup_pr,mq_pr,tipologia,superficie,annoreal,epoca,dich_1,dich_1_1,dich_1_2,data_1_2,dich_2,dich_3,dich_4,dich_5,dich_5_1,dich_6,dich_6_1,datapiano,dich_7,dich_7_1,datasgomb,protocollo,dich_8,dich_9,raffeuro,migleuro,demoleuro,puntraff,puntmigl,puntdemol,scelta,interventoscelto,punteggioscelto,nomeprivacy,privacy,responsabile) " _
-& "SELECT '" & codice & "','" & Trim(Replace(codcori, "'", "''")) & "','" & Trim(Replace(provincor, "'", "''")) & "','" & Trim(Replace(comune, "'", "''")) & "','" & datain & "','" & grado & "','" & classif & "','" & declassif & "','" & Trim(Replace(nome, "'", "''")) & "','" & Trim(Replace(cognome, "'", "''")) & "','" & data_na & "','" & Trim(Replace(regest, "'", "''")) & "','" & Trim(Replace(provest, "'", "''")) & "','" & Trim(Replace(comgest, "'", "''")) & "','" & Trim(Replace(regnat, "'", "''")) & "','" & Trim(Replace(provfis, "'", "''")) & "','" & Trim(Replace(comnat, "'", "''")) & "','" & Trim(Replace(vianat, "'", "''")) & "','" & civicon & "','" & condfis & "','" & qualita & "','" & Trim(Replace(prod_qu, "'", "''")) & "','" & Trim(Replace(procura, "'", "''")) & "','" & data_pr & "','" & Trim(Replace(notaio, "'", "''")) & "','" & Trim(Replace(reper, "'", "''")) & "','" & data_rep & "','" & Trim(Replace(rag_soc, "'", "''")) & "','" & Trim(Replace(sede_leg, "'", "''")) & "','" & Trim(Replace(via_sede, "'", "''")) & "','" & Trim(Replace(codfis_2, "'", "''")) & "','" & intervento & "','" & Trim(Replace(frazione, "'", "''")) & "','" & Trim(Replace(viapiazza, "'", "''")) & "','" & civicoch & "','" & censcheda & "','" & foglio1 & "','" & particella1a & "','" & particella1b & "','" & particella1c & "','" & particella1d & "','" & particella1e & "','" & particella1f & "','" & particella1g & "','" & foglio2 & "','" & particella2a & "','" & particella2b & "','" & particella2c & "','" & particella2d & "','" & particella2e & "','" & particella2f & "','" & particella2g & "','" & foglio3 & "','" & particella3a & "','" & particella3b & "','" & particella3c & "','" & particella3d & "','" & particella3e & "','" & particella3f & "','" & particella3g & "','" & foglio4 & "','" & particella4a & "','" & particella4b & "','" & particella4c & "','" & particella4d & "','" & particella4e & "','" & particella4f & "','" & particella4g & "','" & usoab & "','" & usoar & "','" & usopr & "','" & unitab & "','" & nocccab & "','" & mqab & "','" & unitar & "','" & noccar & "','" & mqar & "','" & unitpr & "','" & nocepr & "','" & mqpr & "','" & tipologia & "','" & supfis & "','" & annoreal & "','" & epoca & "','" & dich1 & "','" & dich1_1 & "','" & dich1_2 & "','" & data1_2 & "','" & dich2 & "','" & dich3 & "','" & dich4 & "','" & dich5 & "','" & dich5_1 & "','" & dich6 & "','" & dich6_1 & "','" & datapiano & "','" & dich7 & "','" & dich7_1 & "','" & datasemb & "','" & protocollo & "','" & dich8 & "','" & dich9 & "','" & raffeuro & "','" & migleuro & "','" & demoleuro & "','" & puntraff & "','" & puntmigl & "','" & puntdemol & "','" & codinterv & "','" & interventoscelto & "','" & punteggiores & "','" & Trim(Replace(nomeprivacy, "'", "''")) & "','" & priv & "','" & Trim(Replace(responsabile, "'", "''")) & "'"
+            Dim sqlstring2 As String = "INSERT into DATI1 (codrich,regin,provin,comin,datin,livello,classif,declassif,Nome,Cognome,datana,regna,provna,comna,regre,provre,comre,viare,civicore,codfis,qualità,prod_qu,procura,data_pr,notaio,reper,data_rep,rag_soc,sede_leg,via_sede,cf_sede,intervento,frazione,viapiazza,civicoch,censito,foglio1,particella1a,particella1b,particella1c,particella1d,particella1e,particella1f,particella1g,foglio2,particella2a,particella2b,particella2c,particella2d,particella2e,particella2f,particella2g,foglio3,particella3a,particella3b,particella3c,particella3d,particella3e,particella3f,particella3g,foglio4,particella4a,particella4b,particella4c,particella4d,particella4e,particella4f,particella4g,uso_ab,uso_ar,uso_pr,unita_ab,noccup_ab,mq_ab,unita_ar,noccup_ar,mq_ar,unita_pr,noccup_pr,mq_pr,tipologia,superficie,annoreal,epoca,dich_1,dich_1_1,dich_1_2,data_1_2,dich_2,dich_3,dich_4,dich_5,dich_5_1,dich_6,dich_6_1,datapiano,dich_7,dich_7_1,datasgomb,protocollo,dich_8,dich_9,raffeuro,migleuro,demoleuro,puntraff,puntmigl,puntdemol,scelta,interventoscelto,punteggioscelto,nomeprivacy,privacy,responsabile,responsabilemodifica) " _
+& "VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
             Dim dbcommand2 As New OleDbCommand(sqlstring2, objconnect)
+            ' OleDb binds the ? marks by position, so the values follow the order of the column list.
+            For Each valore As Object In New Object() {codice, Trim(codcori), Trim(provincor), Trim(comune), datain, grado, classif, declassif, Trim(nome), Trim(cognome), data_na, Trim(regest), Trim(provest), Trim(comgest), Trim(regnat), Trim(provfis), Trim(comnat), Trim(vianat), civicon, condfis, qualita, Trim(prod_qu), Trim(procura), data_pr, Trim(notaio), Trim(reper), data_rep, Trim(rag_soc), Trim(sede_leg), Trim(via_sede), Trim(codfis_2), intervento, Trim(frazione), Trim(viapiazza), civicoch, censcheda, foglio1, particella1a, particella1b, particella1c, particella1d, particella1e, particella1f, particella1g, foglio2, particella2a, particella2b, particella2c, particella2d, particella2e, particella2f, particella2g, foglio3, particella3a, particella3b, particella3c, particella3d, particella3e, particella3f, particella3g, foglio4, particella4a, particella4b, particella4c, particella4d, particella4e, particella4f, particella4g, usoab, usoar, usopr, unitab, nocccab, mqab, unitar, noccar, mqar, unitpr, nocepr, mqpr, tipologia, supfis, annoreal, epoca, dich1, dich1_1, dich1_2, data1_2, dich2, dich3, dich4, dich5, dich5_1, dich6, dich6_1, datapiano, dich7, dich7_1, datasemb, protocollo, dich8, dich9, raffeuro, migleuro, demoleuro, puntraff, puntmigl, puntdemol, codinterv, interventoscelto, punteggiores, Trim(nomeprivacy), priv, Trim(responsabile), responsabilemodifiche}
+                dbcommand2.Parameters.AddWithValue("?", CStr(valore))
+            Next
             Try
                 objconnect.Open()
             Catch exConn As Exception

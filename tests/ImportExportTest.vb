@@ -84,6 +84,32 @@ Public Class ImportExportTest
         importa.Close()
     End Sub
 
+    ' Un apice, il responsabile della modifica e una data di procura vuota (02/01/1900, come per un
+    ' file senza quella colonna) arrivano nel programma.
+    <Theory>
+    <InlineData("protocollo", "P'1", "P'1")>
+    <InlineData("responsabilemodifica", "Anna Neri", "Anna Neri")>
+    <InlineData("data_pr", Nothing, "02/01/1900")>
+    Public Sub ImportaCScriveLaRichiestaDelFileComEInOgniColonna(colonna As String, valore As String, atteso As String)
+        Dim importa = ImportaC("C-4", colonna, If(valore, CObj(DBNull.Value)))
+        Assert.Equal(atteso, CStr(Codici("R8FG79.MDB", colonna)("C-4")))
+        Assert.Empty(Messaggi)
+        importa.Close()
+    End Sub
+
+    ' Un secondo file scelto nella stessa finestra ha le sue liste, non quelle di prima in aggiunta.
+    <Fact>
+    Public Sub ImportaCUnSecondoFileNellaStessaFinestraHaLeSueListe()
+        Dim importa = ImportaC()
+        Scegli(importa.foglionuovo)
+        importa.BTTsfoglia.PerformClick()
+        importa.BTTimporta.PerformClick()
+        Assert.Equal({"2", "1", "1"}, {importa.TXBequa.Text, importa.TXBagg.Text, importa.TXBnon.Text})
+        Assert.Equal({"C-1", "C-2"}, importa.DTGuguali.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
+        VerificaUnione("R8FG79.MDB", "C", importa.TXBresid)
+        importa.Close()
+    End Sub
+
 #Region "Aiuti"
     ''' <summary>Alla prossima finestra dei file (su Mono un Form interno di CommonDialog) scrive il
     ''' percorso nella casella del nome e preme il suo pulsante Apri/Salva.</summary>
