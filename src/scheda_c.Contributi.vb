@@ -209,9 +209,10 @@ Partial Public Class scheda_c
 
         ' These implicit conversions use the current culture and throw InvalidCastException on
         ' empty or non-numeric text. The focus handlers put "0" back into boxes left empty, so the
-        ' numeric boxes normally hold a number here.
+        ' numeric boxes normally hold a number here. TXBaccg stays empty until a comune is chosen,
+        ' and is read as 0 then.
         mq = TXBmq.Text
-        accg = TXBaccg.Text
+        accg = If(TXBaccg.Text = "", "0", TXBaccg.Text)
         unita(1) = TXBunitaAbit.Text
         unita(2) = TXBunitaArte.Text
         unita(3) = TXBunitaProd.Text
@@ -288,7 +289,7 @@ Partial Public Class scheda_c
         Dim par(3) As Single
 
         controllavariazione()
-        accg = TXBaccg.Text
+        accg = If(TXBaccg.Text = "", "0", TXBaccg.Text)
         noccup(1) = TXBoccupAbit.Text
         noccup(2) = TXBoccupArte.Text
         noccup(3) = TXBoccupProd.Text
@@ -315,7 +316,11 @@ Partial Public Class scheda_c
             Fact(j) = (accg * 200000 * (noccup(1) + noccup(2) + noccup(3))) / par(j)
             ' Fact is capped at 100, so a higher ratio of occupants to grant stops raising the
             ' score. A zero grant with a nonzero numerator gives infinity under floating-point
-            ' division, and the cap also turns that into 100.
+            ' division, and the cap also turns that into 100. A zero grant with a zero numerator
+            ' gives NaN, which is taken as 0, as a zero numerator gives with any grant.
+            If Double.IsNaN(Fact(j)) Then
+                Fact(j) = 0
+            End If
             If Fact(j) > 100 Then
                 Fact(j) = 100
             End If

@@ -360,6 +360,17 @@ Public Class SchedaCTest
                                                                      s.TXBpuntraff, s.TXBpuntmigl, s.TXBpuntdem}.Select(Function(t) t.Text)))
     End Sub
 
+    ' Senza superficie né occupanti, entrare nei contributi dà contributi e punteggi 0.
+    <Fact>
+    Public Sub SenzaSuperficieNeOccupantiContributiEPunteggiSonoZero()
+        Dim s = Compila(1)
+
+        Solleva(s.TBRcontrib, "OnEnter", EventArgs.Empty)
+
+        Assert.Equal("0 0 0 0 0 0", String.Join(" ", {s.TXBcontraff, s.TXBcontmigl, s.TXBcontdem,
+                                                       s.TXBpuntraff, s.TXBpuntmigl, s.TXBpuntdem}.Select(Function(t) t.Text)))
+    End Sub
+
     <Theory>
     <InlineData("TXBunitaAbit", "1a,2", "12")>
     <InlineData("TXBunitaArte", "1a,2", "12")>
