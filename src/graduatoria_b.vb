@@ -445,6 +445,8 @@ Public Class graduatoria_b
         Else
             DTGrichieste.Columns.Clear()
         End If
+        ' With no columns there is nothing to rank until the next view.
+        BTTgraduatoria.Enabled = False
 
 
     End Sub
@@ -472,9 +474,9 @@ Public Class graduatoria_b
         Dim denoc1 As String
         Dim denominato1 As Single
         Dim interv1 As String
-        Dim contr1 As Single
-        Dim cofin1 As Single
-        Dim imp1 As Single
+        Dim contr1 As Double
+        Dim cofin1 As Double
+        Dim imp1 As Double
         Dim r As Integer = DTGrichieste.RowCount
         Dim i As Integer
         For i = 0 To r - 1
@@ -485,9 +487,9 @@ Public Class graduatoria_b
             denoc1 = CStr(DTGrichieste(4, i).FormattedValue)
             interv1 = CStr(DTGrichieste(5, i).FormattedValue)
             denominato1 = CSng(DTGrichieste(6, i).FormattedValue)
-            contr1 = CSng(DTGrichieste(7, i).FormattedValue)
-            cofin1 = CSng(DTGrichieste(8, i).FormattedValue)
-            imp1 = CSng(DTGrichieste(9, i).FormattedValue)
+            contr1 = CDbl(DTGrichieste(7, i).FormattedValue)
+            cofin1 = CDbl(DTGrichieste(8, i).FormattedValue)
+            imp1 = CDbl(DTGrichieste(9, i).FormattedValue)
 
             '*******************************************************************
             Dim strConn As String = "data source=" & Application.StartupPath & "\R8FG91.MDB;"
@@ -525,7 +527,7 @@ Public Class graduatoria_b
             ' single-letter code, so the description is what gets stored.
             myCmd1.Parameters.AddWithValue("@intervento", denoc1)
             myCmd1.Parameters.AddWithValue("@denominato", interv1)
-            ' Amounts are stored as text made by CStr from a Single, so their format follows the
+            ' Amounts are stored as text made by CStr from a Double, so their format follows the
             ' current culture.
             myCmd1.Parameters.AddWithValue("@contributo", CStr(contr1))
             myCmd1.Parameters.AddWithValue("@cofinanziamento", CStr(cofin1))
@@ -889,11 +891,12 @@ Public Class graduatoria_b
 
     Private Sub esporta()
         Dim currentTimeString As DateTime = System.DateTime.Now
-        ' Slashes, dots and spaces become underscores so the timestamp can sit in a file name. The
-        ' exact text depends on the current culture's date and time format.
+        ' Slashes, dots, spaces and colons become underscores so the timestamp can sit in a file
+        ' name. The exact text depends on the current culture's date and time format.
         Dim stringdate As String = Trim(Replace(currentTimeString, "/", "_"))
         stringdate = Trim(Replace(stringdate, ".", "_"))
         stringdate = Trim(Replace(stringdate, " ", "_"))
+        stringdate = Trim(Replace(stringdate, ":", "_"))
         '***Apri il database di aggiornamento
         Dim databasename As String = "R8FG91.MDB"
         Dim strConn As String = "data source=" & Application.StartupPath & "\" & databasename & ";"
@@ -922,10 +925,17 @@ Public Class graduatoria_b
         ' SELECT INTO creates the sheet Foglio1 in an Excel 8.0 workbook at the chosen path. It
         ' copies the whole GRADUATORIA table, so every saved row is included, not just the ones in
         ' the grid.
+        ' A file that the dialog let the user replace is removed first: SELECT INTO would find its
+        ' Foglio1 and refuse. A failure is shown, and the connection is closed in any case.
         Dim myCmd As New Data.OleDb.OleDbCommand("SELECT * INTO [Excel 8.0;DATABASE=" & Path & ";HDR=NO;].[Foglio1]from[GRADUATORIA]", myConn)
-        myCmd.ExecuteNonQuery()
+        Try
+            If IO.File.Exists(Path) Then IO.File.Delete(Path)
+            myCmd.ExecuteNonQuery()
+            MessageBox.Show("Il file è stato salvato")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
         myConn.Close()
-        MessageBox.Show("Il file è stato salvato")
     End Sub
 
 End Class

@@ -208,6 +208,8 @@ Public Class graduatoria_c
         Else
             DTGrichieste.Columns.Clear()
         End If
+        ' With no columns there is nothing to rank until the next view.
+        BTTgraduatoria.Enabled = False
     End Sub
 
 

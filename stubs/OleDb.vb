@@ -153,9 +153,16 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ''' <summary>Writes the table, without a header row, as the sheet of an Excel 97-2003
-        ''' workbook at the path given.</summary>
+        ''' workbook at the path given; as Jet, it adds the sheet to a workbook already there,
+        ''' and refuses one that already holds a sheet of that name.</summary>
         Private Function EsportaExcel(percorso As String, foglio As String, tabella As String) As Integer
             Dim libro As New HSSFWorkbook()
+            If File.Exists(percorso.Replace("\"c, "/"c)) Then
+                Using ingresso = File.OpenRead(percorso.Replace("\"c, "/"c))
+                    libro = New HSSFWorkbook(ingresso)
+                End Using
+                If libro.GetSheet(foglio) IsNot Nothing Then Throw New OleDbException("La tabella '" & foglio & "' esiste già.")
+            End If
             Dim pagina = libro.CreateSheet(foglio)
             Dim n = 0
             Using leggi As New SqliteCommand("SELECT * FROM [" & tabella & "]", connessione.Sqlite)

@@ -62,10 +62,10 @@ Public Class GraduatorieTest
             End Sub)
     End Sub
 
-    ' Una riga a richiesta nell'ordine della graduatoria, i numeri come numeri; salvare di nuovo
-    ' rimpiazza le righe.
+    ' Una riga a richiesta nell'ordine della graduatoria, i numeri come numeri e con tutte le loro
+    ' cifre; salvare di nuovo rimpiazza le righe.
     <Theory>
-    <InlineData("b", "R8FG91.MDB", "B1|Calabria|Cosenza|Rende|Miglioramento sismico|Scuola|100000|20000,25|120000")>
+    <InlineData("b", "R8FG91.MDB", "B1|Calabria|Cosenza|Rende|Miglioramento sismico|Scuola|100000|20000,25|120000,75")>
     <InlineData("c", "R8FG90.MDB", "C2|Bianchi|Anna|Acri|B|85|80000")>
     Public Sub SalvaScriveLaGraduatoriaUnaRigaARichiesta(lettera As String, file As String, primaAttesa As String)
         ConGraduatoria(lettera,
@@ -84,7 +84,7 @@ Public Class GraduatorieTest
     ' colonne della griglia, non l'indice di rischio. La seconda stampa nella stessa finestra
     ' riscrive lo stesso file: la prima deve averlo chiuso.
     <Theory>
-    <InlineData("b", "B1|Rende|Miglioramento sismico|Scuola|100000|20000,25|120000")>
+    <InlineData("b", "B1|Rende|Miglioramento sismico|Scuola|100000|20000,25|120000,75")>
     <InlineData("c", "C2|Bianchi|Anna|Acri|B|85|80000")>
     Public Sub StampaScriveIlPdfConLeColonneDelleIntestazioni(lettera As String, rigaAttesa As String)
         Dim cartella = Path.Combine(Application.StartupPath, "graduatoria_regionale_" & lettera)
@@ -101,6 +101,7 @@ Public Class GraduatorieTest
             End Sub)
     End Sub
 
+    ' Il nome proposto è un nome di file valido; una seconda esportazione rimpiazza la cartella.
     <Fact>
     Public Sub EsportaScriveLaGraduatoriaInUnaCartellaExcel()
         Dim xls = Path.Combine(Path.GetTempPath(), "graduatoria prova.xls")
@@ -110,7 +111,11 @@ Public Class GraduatorieTest
                 Salva(f)
                 SalvaCome(xls)
                 Voce(f, "BTTesporta").PerformClick()
-                Assert.Contains("Il file è stato salvato", Messaggi)
+                Assert.Matches("^graduatoria_[^:/ ]+\.xls$", proposto)
+                Finestre.Risposta = DialogResult.Yes
+                SalvaCome(xls)
+                Voce(f, "BTTesporta").PerformClick()
+                Assert.Equal(2, Messaggi.Where(Function(m) m = "Il file è stato salvato").Count())
                 Using flusso = File.OpenRead(xls)
                     Dim foglio = New HSSFWorkbook(flusso).GetSheet("Foglio1")
                     Assert.Equal(4, foglio.PhysicalNumberOfRows)
@@ -133,6 +138,7 @@ Public Class GraduatorieTest
                 Voce(f, "BTTvisualizza").PerformClick()
                 Voce(f, "BTTannulla").PerformClick()
                 Assert.Equal(0, Controllo(Of DataGridView)(f, "DTGrichieste").Columns.Count)
+                Assert.False(Voce(f, "BTTgraduatoria").Enabled)
                 Assert.Equal(provincia, Controllo(Of ComboBox)(f, "CMBprovincia").Text)
                 Assert.Equal(comune, Controllo(Of ComboBox)(f, "CMBcomune").Text)
             End Sub)
@@ -160,7 +166,7 @@ Public Class GraduatorieTest
         Finestre.Azzera()
         BancaDati.Nuova()
         BancaDati.Esegui("R8FG70.MDB", "INSERT INTO DATI1 (codrich, regin, provin, comin, intervento, denominato, indice, contributo, cofinanziamento, importo) VALUES " &
-            "('B1', 'Calabria', 'Cosenza', 'Rende', 'M', 'Scuola', 0.37, 100000, 20000.25, 120000)," &
+            "('B1', 'Calabria', 'Cosenza', 'Rende', 'M', 'Scuola', 0.37, 100000, 20000.25, 120000.75)," &
             "('B2', 'Calabria', 'Cosenza', 'Acri', 'R', 'Municipio', 0.21, 80000, 10000, 90000)," &
             "('B3', 'Calabria', 'Catanzaro', 'Soverato', 'D', 'Palestra', 0.83, 50000, 5000, 55000)," &
             "('B4', 'Calabria', 'Cosenza', 'Rende', 'M', 'Ponte', 0.12, 500, 100, 600)," &
@@ -243,8 +249,12 @@ Public Class GraduatorieTest
         Next
     End Sub
 
-    ''' <summary>Il SaveFileDialog di Mono è un Form (CommonDialog+DialogForm): alla sua apertura gli
-    ''' si scrive il percorso nella casella del nome e si preme il suo pulsante Save.</summary>
+    ' Il nome di file che l'ultimo dialogo di SalvaCome proponeva.
+    Private proposto As String
+
+    ''' <summary>Il SaveFileDialog di Mono è un Form (CommonDialog+DialogForm): alla sua apertura se
+    ''' ne annota il nome proposto, gli si scrive il percorso nella casella del nome e si preme il
+    ''' suo pulsante Save.</summary>
     Private Sub SalvaCome(percorso As String)
         Dim orologio As New Timer With {.Interval = 30}
         AddHandler orologio.Tick,
@@ -252,7 +262,9 @@ Public Class GraduatorieTest
                 Dim dialogo = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(d) d.Visible AndAlso d.GetType().Name = "DialogForm")
                 If dialogo Is Nothing Then Return
                 orologio.Dispose()
-                dialogo.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = percorso
+                Dim nome = dialogo.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                proposto = nome.Text
+                nome.Text = percorso
                 DirectCast(dialogo.AcceptButton, Button).PerformClick()
             End Sub
         orologio.Start()
