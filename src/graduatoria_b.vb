@@ -929,7 +929,7 @@ Public Class graduatoria_b
         ' Foglio1 and refuse. A failure is shown, and the connection is closed in any case.
         Dim myCmd As New Data.OleDb.OleDbCommand("SELECT * INTO [Excel 8.0;DATABASE=" & Path & ";HDR=NO;].[Foglio1]from[GRADUATORIA]", myConn)
         Try
-            If IO.File.Exists(Path) Then IO.File.Delete(Path)
+            IO.File.Delete(Path)
             myCmd.ExecuteNonQuery()
             MessageBox.Show("Il file è stato salvato")
         Catch ex As Exception

@@ -156,9 +156,10 @@ Namespace Global.System.Data.OleDb
         ''' workbook at the path given; as Jet, it adds the sheet to a workbook already there,
         ''' and refuses one that already holds a sheet of that name.</summary>
         Private Function EsportaExcel(percorso As String, foglio As String, tabella As String) As Integer
+            Dim destinazione = percorso.Replace("\"c, "/"c)
             Dim libro As New HSSFWorkbook()
-            If File.Exists(percorso.Replace("\"c, "/"c)) Then
-                Using ingresso = File.OpenRead(percorso.Replace("\"c, "/"c))
+            If File.Exists(destinazione) Then
+                Using ingresso = File.OpenRead(destinazione)
                     libro = New HSSFWorkbook(ingresso)
                 End Using
                 If libro.GetSheet(foglio) IsNot Nothing Then Throw New OleDbException("La tabella '" & foglio & "' esiste già.")
@@ -181,7 +182,7 @@ Namespace Global.System.Data.OleDb
                     End While
                 End Using
             End Using
-            Using uscita As New FileStream(percorso.Replace("\"c, "/"c), FileMode.Create)
+            Using uscita As New FileStream(destinazione, FileMode.Create)
                 libro.Write(uscita)
             End Using
             Return n
